@@ -1,0 +1,927 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class AS008
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AS008))
+        Me.DataColumn31 = New System.Data.DataColumn
+        Me.LblHeader = New DevExpress.XtraEditors.LabelControl
+        Me.DataColumn30 = New System.Data.DataColumn
+        Me.DataColumn32 = New System.Data.DataColumn
+        Me.DataColumn27 = New System.Data.DataColumn
+        Me.DataColumn29 = New System.Data.DataColumn
+        Me.DataColumn33 = New System.Data.DataColumn
+        Me.DataColumn28 = New System.Data.DataColumn
+        Me.DataColumn34 = New System.Data.DataColumn
+        Me.colASSET_CODE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.DataColumn35 = New System.Data.DataColumn
+        Me.colAC_CODE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.GridBand1 = New DevExpress.XtraGrid.Views.BandedGrid.GridBand
+        Me.colDEPARTMENT_ID = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colREPORT_DP_FLAG = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.ResCheck = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Me.colDESTROY_FLAG = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colPURCHASE_CODE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colDESCRIPTION = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colMODEL = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colQTY = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colPRICE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colREF = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colREMARK = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colBUY_DATE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colLIFE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colEXPIRE_DATE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colBEGIN_DATE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colEND_DATE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colLOCATION = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colDESTROY_NO = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colEMP_CODE = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colEMP_NAME = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colCANCEL_FLAG = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colDELETE_FLAG = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colTRANS_FLAG = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colUSER_ID = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.colUPDATE_TIME = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+        Me.DataColumn36 = New System.Data.DataColumn
+        Me.GridBand2 = New DevExpress.XtraGrid.Views.BandedGrid.GridBand
+        Me.DataColumn26 = New System.Data.DataColumn
+        Me.BandedGridView1 = New DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl
+        Me.DataSet1 = New System.Data.DataSet
+        Me.DataTable1 = New System.Data.DataTable
+        Me.DataColumn1 = New System.Data.DataColumn
+        Me.DataColumn2 = New System.Data.DataColumn
+        Me.DataColumn3 = New System.Data.DataColumn
+        Me.DataColumn4 = New System.Data.DataColumn
+        Me.DataColumn5 = New System.Data.DataColumn
+        Me.DataColumn6 = New System.Data.DataColumn
+        Me.DataColumn7 = New System.Data.DataColumn
+        Me.DataColumn8 = New System.Data.DataColumn
+        Me.DataColumn9 = New System.Data.DataColumn
+        Me.DataColumn10 = New System.Data.DataColumn
+        Me.DataColumn11 = New System.Data.DataColumn
+        Me.DataColumn12 = New System.Data.DataColumn
+        Me.DataColumn13 = New System.Data.DataColumn
+        Me.DataColumn14 = New System.Data.DataColumn
+        Me.DataColumn15 = New System.Data.DataColumn
+        Me.DataColumn16 = New System.Data.DataColumn
+        Me.DataColumn17 = New System.Data.DataColumn
+        Me.DataColumn18 = New System.Data.DataColumn
+        Me.DataColumn19 = New System.Data.DataColumn
+        Me.DataColumn20 = New System.Data.DataColumn
+        Me.DataColumn21 = New System.Data.DataColumn
+        Me.DataColumn22 = New System.Data.DataColumn
+        Me.DataColumn23 = New System.Data.DataColumn
+        Me.DataColumn24 = New System.Data.DataColumn
+        Me.DataColumn25 = New System.Data.DataColumn
+        Me.BtnReport = New DevExpress.XtraEditors.SimpleButton
+        Me.PictureEdit1 = New DevExpress.XtraEditors.PictureEdit
+        Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl
+        Me.RepositoryItemTextEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+        Me.RepositoryItemCheckEdit3 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Me.RepositoryItemTextEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+        Me.RepositoryItemCheckEdit2 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Me.RepositoryItemCheckEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+        Me.tbxDateformat = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.BtnNoReport = New DevExpress.XtraEditors.SimpleButton
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit
+        Me.LueDepartCode = New DevExpress.XtraEditors.LookUpEdit
+        Me.LueAssetGroup = New DevExpress.XtraEditors.LookUpEdit
+        Me.TextEdit2 = New DevExpress.XtraEditors.TextEdit
+        Me.rdoFixAsset = New DevExpress.XtraEditors.RadioGroup
+        Me.CboAssetType1 = New BraroVio.CboAssetType
+        CType(Me.ResCheck, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BandedGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelControl1.SuspendLayout()
+        CType(Me.RepositoryItemTextEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemCheckEdit3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemCheckEdit2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.tbxDateformat, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LueDepartCode.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LueAssetGroup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.rdoFixAsset.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'DataColumn31
+        '
+        Me.DataColumn31.ColumnName = "EMP_NAME"
+        '
+        'LblHeader
+        '
+        Me.LblHeader.Appearance.Font = New System.Drawing.Font("Arial", 20.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblHeader.Appearance.Options.UseFont = True
+        Me.LblHeader.Location = New System.Drawing.Point(59, 7)
+        Me.LblHeader.Name = "LblHeader"
+        Me.LblHeader.Size = New System.Drawing.Size(652, 32)
+        Me.LblHeader.TabIndex = 0
+        Me.LblHeader.Text = "[AS008]  Display in Report or Not Display in Report"
+        '
+        'DataColumn30
+        '
+        Me.DataColumn30.ColumnName = "EMP_CODE"
+        '
+        'DataColumn32
+        '
+        Me.DataColumn32.ColumnName = "USER_ID"
+        '
+        'DataColumn27
+        '
+        Me.DataColumn27.ColumnName = "EXT_BR_FLAG"
+        '
+        'DataColumn29
+        '
+        Me.DataColumn29.ColumnName = "ASSET_GROUP"
+        '
+        'DataColumn33
+        '
+        Me.DataColumn33.ColumnName = "UPDATE_DATE"
+        '
+        'DataColumn28
+        '
+        Me.DataColumn28.ColumnName = "TRANS_DATE"
+        '
+        'DataColumn34
+        '
+        Me.DataColumn34.ColumnName = "DESCRIPTION"
+        '
+        'colASSET_CODE
+        '
+        Me.colASSET_CODE.Caption = "Asset Code"
+        Me.colASSET_CODE.FieldName = "ASSET_CODE"
+        Me.colASSET_CODE.Name = "colASSET_CODE"
+        Me.colASSET_CODE.Visible = True
+        Me.colASSET_CODE.Width = 137
+        '
+        'DataColumn35
+        '
+        Me.DataColumn35.ColumnName = "DEPARTMENT_ID"
+        '
+        'colAC_CODE
+        '
+        Me.colAC_CODE.Caption = "A/C Code"
+        Me.colAC_CODE.FieldName = "AC_CODE"
+        Me.colAC_CODE.Name = "colAC_CODE"
+        Me.colAC_CODE.Visible = True
+        Me.colAC_CODE.Width = 90
+        '
+        'GridBand1
+        '
+        Me.GridBand1.Caption = "Detail"
+        Me.GridBand1.Columns.Add(Me.colDEPARTMENT_ID)
+        Me.GridBand1.Columns.Add(Me.colREPORT_DP_FLAG)
+        Me.GridBand1.Columns.Add(Me.colDESTROY_FLAG)
+        Me.GridBand1.Columns.Add(Me.colPURCHASE_CODE)
+        Me.GridBand1.Columns.Add(Me.colDESCRIPTION)
+        Me.GridBand1.Columns.Add(Me.colMODEL)
+        Me.GridBand1.Columns.Add(Me.colQTY)
+        Me.GridBand1.Columns.Add(Me.colPRICE)
+        Me.GridBand1.Columns.Add(Me.colREF)
+        Me.GridBand1.Columns.Add(Me.colREMARK)
+        Me.GridBand1.Columns.Add(Me.colBUY_DATE)
+        Me.GridBand1.Columns.Add(Me.colLIFE)
+        Me.GridBand1.Columns.Add(Me.colEXPIRE_DATE)
+        Me.GridBand1.Columns.Add(Me.colBEGIN_DATE)
+        Me.GridBand1.Columns.Add(Me.colEND_DATE)
+        Me.GridBand1.Columns.Add(Me.colLOCATION)
+        Me.GridBand1.Columns.Add(Me.colDESTROY_NO)
+        Me.GridBand1.Columns.Add(Me.colEMP_CODE)
+        Me.GridBand1.Columns.Add(Me.colEMP_NAME)
+        Me.GridBand1.Columns.Add(Me.colCANCEL_FLAG)
+        Me.GridBand1.Columns.Add(Me.colDELETE_FLAG)
+        Me.GridBand1.Columns.Add(Me.colTRANS_FLAG)
+        Me.GridBand1.Columns.Add(Me.colUSER_ID)
+        Me.GridBand1.Columns.Add(Me.colUPDATE_TIME)
+        Me.GridBand1.MinWidth = 20
+        Me.GridBand1.Name = "GridBand1"
+        Me.GridBand1.OptionsBand.AllowMove = False
+        Me.GridBand1.OptionsBand.AllowPress = False
+        Me.GridBand1.Width = 2218
+        '
+        'colDEPARTMENT_ID
+        '
+        Me.colDEPARTMENT_ID.Caption = "DEPARTMENT"
+        Me.colDEPARTMENT_ID.FieldName = "DEPARTMENT_ID"
+        Me.colDEPARTMENT_ID.Name = "colDEPARTMENT_ID"
+        Me.colDEPARTMENT_ID.Visible = True
+        Me.colDEPARTMENT_ID.Width = 110
+        '
+        'colREPORT_DP_FLAG
+        '
+        Me.colREPORT_DP_FLAG.Caption = "No Report"
+        Me.colREPORT_DP_FLAG.ColumnEdit = Me.ResCheck
+        Me.colREPORT_DP_FLAG.FieldName = "REPORT_DP_FLAG"
+        Me.colREPORT_DP_FLAG.Name = "colREPORT_DP_FLAG"
+        Me.colREPORT_DP_FLAG.Visible = True
+        Me.colREPORT_DP_FLAG.Width = 85
+        '
+        'ResCheck
+        '
+        Me.ResCheck.AutoHeight = False
+        Me.ResCheck.Name = "ResCheck"
+        Me.ResCheck.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.ResCheck.ValueChecked = "*"
+        Me.ResCheck.ValueUnchecked = Nothing
+        '
+        'colDESTROY_FLAG
+        '
+        Me.colDESTROY_FLAG.Caption = "Destroyed"
+        Me.colDESTROY_FLAG.ColumnEdit = Me.ResCheck
+        Me.colDESTROY_FLAG.FieldName = "DESTROY_FLAG"
+        Me.colDESTROY_FLAG.Name = "colDESTROY_FLAG"
+        Me.colDESTROY_FLAG.Visible = True
+        Me.colDESTROY_FLAG.Width = 95
+        '
+        'colPURCHASE_CODE
+        '
+        Me.colPURCHASE_CODE.Caption = "Purchase Code"
+        Me.colPURCHASE_CODE.FieldName = "PURCHASE_CODE"
+        Me.colPURCHASE_CODE.Name = "colPURCHASE_CODE"
+        Me.colPURCHASE_CODE.Visible = True
+        Me.colPURCHASE_CODE.Width = 118
+        '
+        'colDESCRIPTION
+        '
+        Me.colDESCRIPTION.Caption = "DESCRIPTION"
+        Me.colDESCRIPTION.FieldName = "DESCRIPTION"
+        Me.colDESCRIPTION.Name = "colDESCRIPTION"
+        Me.colDESCRIPTION.Visible = True
+        Me.colDESCRIPTION.Width = 128
+        '
+        'colMODEL
+        '
+        Me.colMODEL.Caption = "Model"
+        Me.colMODEL.FieldName = "MODEL"
+        Me.colMODEL.Name = "colMODEL"
+        Me.colMODEL.Visible = True
+        Me.colMODEL.Width = 81
+        '
+        'colQTY
+        '
+        Me.colQTY.Caption = "Qty"
+        Me.colQTY.FieldName = "QTY"
+        Me.colQTY.Name = "colQTY"
+        Me.colQTY.Visible = True
+        Me.colQTY.Width = 60
+        '
+        'colPRICE
+        '
+        Me.colPRICE.Caption = "Price"
+        Me.colPRICE.DisplayFormat.FormatString = "N2"
+        Me.colPRICE.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colPRICE.FieldName = "PRICE"
+        Me.colPRICE.Name = "colPRICE"
+        Me.colPRICE.Visible = True
+        '
+        'colREF
+        '
+        Me.colREF.Caption = "Reference"
+        Me.colREF.FieldName = "REF"
+        Me.colREF.Name = "colREF"
+        Me.colREF.Visible = True
+        Me.colREF.Width = 87
+        '
+        'colREMARK
+        '
+        Me.colREMARK.Caption = "Remark"
+        Me.colREMARK.FieldName = "REMARK"
+        Me.colREMARK.Name = "colREMARK"
+        Me.colREMARK.Visible = True
+        Me.colREMARK.Width = 119
+        '
+        'colBUY_DATE
+        '
+        Me.colBUY_DATE.Caption = "Buy Date"
+        Me.colBUY_DATE.FieldName = "BUY_DATE"
+        Me.colBUY_DATE.Name = "colBUY_DATE"
+        Me.colBUY_DATE.Visible = True
+        Me.colBUY_DATE.Width = 76
+        '
+        'colLIFE
+        '
+        Me.colLIFE.Caption = "Life"
+        Me.colLIFE.FieldName = "LIFE"
+        Me.colLIFE.Name = "colLIFE"
+        Me.colLIFE.Visible = True
+        Me.colLIFE.Width = 45
+        '
+        'colEXPIRE_DATE
+        '
+        Me.colEXPIRE_DATE.Caption = "Expire Date"
+        Me.colEXPIRE_DATE.FieldName = "EXPIRE_DATE"
+        Me.colEXPIRE_DATE.Name = "colEXPIRE_DATE"
+        Me.colEXPIRE_DATE.Visible = True
+        Me.colEXPIRE_DATE.Width = 89
+        '
+        'colBEGIN_DATE
+        '
+        Me.colBEGIN_DATE.Caption = "Begin Date"
+        Me.colBEGIN_DATE.FieldName = "BEGIN_DATE"
+        Me.colBEGIN_DATE.Name = "colBEGIN_DATE"
+        Me.colBEGIN_DATE.Visible = True
+        Me.colBEGIN_DATE.Width = 88
+        '
+        'colEND_DATE
+        '
+        Me.colEND_DATE.Caption = "วันที่ขาย/ทำลาย"
+        Me.colEND_DATE.FieldName = "END_DATE"
+        Me.colEND_DATE.Name = "colEND_DATE"
+        Me.colEND_DATE.Visible = True
+        Me.colEND_DATE.Width = 114
+        '
+        'colLOCATION
+        '
+        Me.colLOCATION.Caption = "Location"
+        Me.colLOCATION.FieldName = "LOCATION"
+        Me.colLOCATION.Name = "colLOCATION"
+        Me.colLOCATION.Visible = True
+        Me.colLOCATION.Width = 84
+        '
+        'colDESTROY_NO
+        '
+        Me.colDESTROY_NO.Caption = "Destroy #"
+        Me.colDESTROY_NO.FieldName = "DESTROY_NO"
+        Me.colDESTROY_NO.Name = "colDESTROY_NO"
+        Me.colDESTROY_NO.Visible = True
+        Me.colDESTROY_NO.Width = 88
+        '
+        'colEMP_CODE
+        '
+        Me.colEMP_CODE.Caption = "รหัสผู้รับผิดชอบ"
+        Me.colEMP_CODE.FieldName = "EMP_CODE"
+        Me.colEMP_CODE.Name = "colEMP_CODE"
+        Me.colEMP_CODE.Visible = True
+        Me.colEMP_CODE.Width = 107
+        '
+        'colEMP_NAME
+        '
+        Me.colEMP_NAME.Caption = "ชื่อผู้รับผิดชอบ"
+        Me.colEMP_NAME.FieldName = "EMP_NAME"
+        Me.colEMP_NAME.Name = "colEMP_NAME"
+        Me.colEMP_NAME.Visible = True
+        Me.colEMP_NAME.Width = 111
+        '
+        'colCANCEL_FLAG
+        '
+        Me.colCANCEL_FLAG.Caption = "Cancelled"
+        Me.colCANCEL_FLAG.ColumnEdit = Me.ResCheck
+        Me.colCANCEL_FLAG.FieldName = "CANCEL_FLAG"
+        Me.colCANCEL_FLAG.Name = "colCANCEL_FLAG"
+        Me.colCANCEL_FLAG.Visible = True
+        '
+        'colDELETE_FLAG
+        '
+        Me.colDELETE_FLAG.Caption = "Deleted"
+        Me.colDELETE_FLAG.ColumnEdit = Me.ResCheck
+        Me.colDELETE_FLAG.FieldName = "DELETE_FLAG"
+        Me.colDELETE_FLAG.Name = "colDELETE_FLAG"
+        Me.colDELETE_FLAG.Visible = True
+        Me.colDELETE_FLAG.Width = 74
+        '
+        'colTRANS_FLAG
+        '
+        Me.colTRANS_FLAG.Caption = "Transfer Flag"
+        Me.colTRANS_FLAG.ColumnEdit = Me.ResCheck
+        Me.colTRANS_FLAG.FieldName = "TRANS_FLAG"
+        Me.colTRANS_FLAG.Name = "colTRANS_FLAG"
+        Me.colTRANS_FLAG.Visible = True
+        Me.colTRANS_FLAG.Width = 99
+        '
+        'colUSER_ID
+        '
+        Me.colUSER_ID.Caption = "Update User"
+        Me.colUSER_ID.FieldName = "USER_ID"
+        Me.colUSER_ID.Name = "colUSER_ID"
+        Me.colUSER_ID.Visible = True
+        Me.colUSER_ID.Width = 96
+        '
+        'colUPDATE_TIME
+        '
+        Me.colUPDATE_TIME.Caption = "Update Time"
+        Me.colUPDATE_TIME.FieldName = "UPDATE_DATE"
+        Me.colUPDATE_TIME.Name = "colUPDATE_TIME"
+        Me.colUPDATE_TIME.Visible = True
+        Me.colUPDATE_TIME.Width = 114
+        '
+        'DataColumn36
+        '
+        Me.DataColumn36.ColumnName = "RATE"
+        Me.DataColumn36.DataType = GetType(Decimal)
+        '
+        'GridBand2
+        '
+        Me.GridBand2.Caption = "Asset Code"
+        Me.GridBand2.Columns.Add(Me.colAC_CODE)
+        Me.GridBand2.Columns.Add(Me.colASSET_CODE)
+        Me.GridBand2.Fixed = DevExpress.XtraGrid.Columns.FixedStyle.Left
+        Me.GridBand2.MinWidth = 20
+        Me.GridBand2.Name = "GridBand2"
+        Me.GridBand2.Width = 227
+        '
+        'DataColumn26
+        '
+        Me.DataColumn26.ColumnName = "PHOTO_ASSET"
+        Me.DataColumn26.DataType = GetType(Byte())
+        '
+        'BandedGridView1
+        '
+        Me.BandedGridView1.Appearance.HeaderPanel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.BandedGridView1.Appearance.HeaderPanel.Options.UseFont = True
+        Me.BandedGridView1.Appearance.HeaderPanel.Options.UseTextOptions = True
+        Me.BandedGridView1.Appearance.HeaderPanel.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.BandedGridView1.Bands.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.GridBand() {Me.GridBand2, Me.GridBand1})
+        Me.BandedGridView1.Columns.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn() {Me.colAC_CODE, Me.colASSET_CODE, Me.colPURCHASE_CODE, Me.colMODEL, Me.colQTY, Me.colPRICE, Me.colREF, Me.colREMARK, Me.colBUY_DATE, Me.colLIFE, Me.colEXPIRE_DATE, Me.colBEGIN_DATE, Me.colEND_DATE, Me.colLOCATION, Me.colDESTROY_FLAG, Me.colDESTROY_NO, Me.colEMP_CODE, Me.colEMP_NAME, Me.colREPORT_DP_FLAG, Me.colCANCEL_FLAG, Me.colDELETE_FLAG, Me.colTRANS_FLAG, Me.colUSER_ID, Me.colUPDATE_TIME, Me.colDESCRIPTION, Me.colDEPARTMENT_ID})
+        Me.BandedGridView1.CustomizationFormBounds = New System.Drawing.Rectangle(1015, 566, 217, 222)
+        Me.BandedGridView1.GridControl = Me.GridControl1
+        Me.BandedGridView1.Name = "BandedGridView1"
+        Me.BandedGridView1.OptionsBehavior.Editable = False
+        Me.BandedGridView1.OptionsCustomization.AllowGroup = False
+        Me.BandedGridView1.OptionsSelection.MultiSelect = True
+        Me.BandedGridView1.OptionsView.ColumnAutoWidth = False
+        Me.BandedGridView1.OptionsView.ShowGroupPanel = False
+        Me.BandedGridView1.OptionsView.ShowIndicator = False
+        '
+        'GridControl1
+        '
+        Me.GridControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.GridControl1.DataMember = "Table1"
+        Me.GridControl1.DataSource = Me.DataSet1
+        Me.GridControl1.EmbeddedNavigator.Name = ""
+        Me.GridControl1.Location = New System.Drawing.Point(12, 98)
+        Me.GridControl1.MainView = Me.BandedGridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.ResCheck})
+        Me.GridControl1.Size = New System.Drawing.Size(836, 534)
+        Me.GridControl1.TabIndex = 121
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.BandedGridView1})
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "NewDataSet"
+        Me.DataSet1.Tables.AddRange(New System.Data.DataTable() {Me.DataTable1})
+        '
+        'DataTable1
+        '
+        Me.DataTable1.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn1, Me.DataColumn2, Me.DataColumn3, Me.DataColumn4, Me.DataColumn5, Me.DataColumn6, Me.DataColumn7, Me.DataColumn8, Me.DataColumn9, Me.DataColumn10, Me.DataColumn11, Me.DataColumn12, Me.DataColumn13, Me.DataColumn14, Me.DataColumn15, Me.DataColumn16, Me.DataColumn17, Me.DataColumn18, Me.DataColumn19, Me.DataColumn20, Me.DataColumn21, Me.DataColumn22, Me.DataColumn23, Me.DataColumn24, Me.DataColumn25, Me.DataColumn26, Me.DataColumn27, Me.DataColumn28, Me.DataColumn29, Me.DataColumn30, Me.DataColumn31, Me.DataColumn32, Me.DataColumn33, Me.DataColumn34, Me.DataColumn35, Me.DataColumn36})
+        Me.DataTable1.TableName = "Table1"
+        '
+        'DataColumn1
+        '
+        Me.DataColumn1.ColumnName = "AC_CODE"
+        '
+        'DataColumn2
+        '
+        Me.DataColumn2.ColumnName = "ASSET_CODE"
+        '
+        'DataColumn3
+        '
+        Me.DataColumn3.ColumnName = "PURCHASE_CODE"
+        '
+        'DataColumn4
+        '
+        Me.DataColumn4.ColumnName = "ASSET_GROUP_DESC"
+        '
+        'DataColumn5
+        '
+        Me.DataColumn5.ColumnName = "MODEL"
+        '
+        'DataColumn6
+        '
+        Me.DataColumn6.ColumnName = "QTY"
+        '
+        'DataColumn7
+        '
+        Me.DataColumn7.ColumnName = "PRICE"
+        Me.DataColumn7.DataType = GetType(Decimal)
+        '
+        'DataColumn8
+        '
+        Me.DataColumn8.ColumnName = "REF"
+        '
+        'DataColumn9
+        '
+        Me.DataColumn9.ColumnName = "REMARK"
+        '
+        'DataColumn10
+        '
+        Me.DataColumn10.ColumnName = "BUY_DATE"
+        '
+        'DataColumn11
+        '
+        Me.DataColumn11.ColumnName = "LIFE"
+        Me.DataColumn11.DataType = GetType(Decimal)
+        '
+        'DataColumn12
+        '
+        Me.DataColumn12.ColumnName = "EXPIRE_DATE"
+        '
+        'DataColumn13
+        '
+        Me.DataColumn13.ColumnName = "BEGIN_DATE"
+        '
+        'DataColumn14
+        '
+        Me.DataColumn14.ColumnName = "END_DATE"
+        '
+        'DataColumn15
+        '
+        Me.DataColumn15.ColumnName = "CANCEL_FLAG"
+        '
+        'DataColumn16
+        '
+        Me.DataColumn16.ColumnName = "DELETE_FLAG"
+        '
+        'DataColumn17
+        '
+        Me.DataColumn17.ColumnName = "REPORT_DP_FLAG"
+        '
+        'DataColumn18
+        '
+        Me.DataColumn18.ColumnName = "LOCATION"
+        '
+        'DataColumn19
+        '
+        Me.DataColumn19.ColumnName = "TRANS_FLAG"
+        '
+        'DataColumn20
+        '
+        Me.DataColumn20.ColumnName = "TRANSFER_TO"
+        '
+        'DataColumn21
+        '
+        Me.DataColumn21.ColumnName = "TRANSFER_FROM"
+        '
+        'DataColumn22
+        '
+        Me.DataColumn22.ColumnName = "DESTROY_FLAG"
+        '
+        'DataColumn23
+        '
+        Me.DataColumn23.ColumnName = "DEPRE_FLAG"
+        '
+        'DataColumn24
+        '
+        Me.DataColumn24.ColumnName = "DESTROY_NO"
+        '
+        'DataColumn25
+        '
+        Me.DataColumn25.ColumnName = "TEMP_TRANS_FROM"
+        '
+        'BtnReport
+        '
+        Me.BtnReport.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BtnReport.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnReport.Appearance.Options.UseFont = True
+        Me.BtnReport.Image = Global.BraroVio.My.Resources.Resources.FloppyColor24
+        Me.BtnReport.Location = New System.Drawing.Point(854, 98)
+        Me.BtnReport.LookAndFeel.SkinName = "iMaginary"
+        Me.BtnReport.Name = "BtnReport"
+        Me.BtnReport.Size = New System.Drawing.Size(126, 40)
+        Me.BtnReport.TabIndex = 122
+        Me.BtnReport.Text = "Report"
+        '
+        'PictureEdit1
+        '
+        Me.PictureEdit1.EditValue = CType(resources.GetObject("PictureEdit1.EditValue"), Object)
+        Me.PictureEdit1.Location = New System.Drawing.Point(12, 1)
+        Me.PictureEdit1.Name = "PictureEdit1"
+        Me.PictureEdit1.Properties.Appearance.BackColor = System.Drawing.Color.Transparent
+        Me.PictureEdit1.Properties.Appearance.Options.UseBackColor = True
+        Me.PictureEdit1.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.PictureEdit1.Size = New System.Drawing.Size(40, 40)
+        Me.PictureEdit1.TabIndex = 1
+        '
+        'PanelControl1
+        '
+        Me.PanelControl1.Appearance.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.PanelControl1.Appearance.BackColor2 = System.Drawing.Color.LightGray
+        Me.PanelControl1.Appearance.GradientMode = System.Drawing.Drawing2D.LinearGradientMode.Vertical
+        Me.PanelControl1.Appearance.Options.UseBackColor = True
+        Me.PanelControl1.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
+        Me.PanelControl1.Controls.Add(Me.PictureEdit1)
+        Me.PanelControl1.Controls.Add(Me.LblHeader)
+        Me.PanelControl1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.PanelControl1.Location = New System.Drawing.Point(0, 0)
+        Me.PanelControl1.LookAndFeel.Style = DevExpress.LookAndFeel.LookAndFeelStyle.Flat
+        Me.PanelControl1.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.PanelControl1.Name = "PanelControl1"
+        Me.PanelControl1.Size = New System.Drawing.Size(992, 46)
+        Me.PanelControl1.TabIndex = 119
+        Me.PanelControl1.Text = "PanelControl1"
+        '
+        'RepositoryItemTextEdit2
+        '
+        Me.RepositoryItemTextEdit2.AutoHeight = False
+        Me.RepositoryItemTextEdit2.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
+        Me.RepositoryItemTextEdit2.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.RepositoryItemTextEdit2.Mask.UseMaskAsDisplayFormat = True
+        Me.RepositoryItemTextEdit2.Name = "RepositoryItemTextEdit2"
+        '
+        'RepositoryItemCheckEdit3
+        '
+        Me.RepositoryItemCheckEdit3.AutoHeight = False
+        Me.RepositoryItemCheckEdit3.Name = "RepositoryItemCheckEdit3"
+        Me.RepositoryItemCheckEdit3.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.RepositoryItemCheckEdit3.ValueChecked = "*"
+        Me.RepositoryItemCheckEdit3.ValueUnchecked = Nothing
+        '
+        'RepositoryItemTextEdit1
+        '
+        Me.RepositoryItemTextEdit1.AutoHeight = False
+        Me.RepositoryItemTextEdit1.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
+        Me.RepositoryItemTextEdit1.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.RepositoryItemTextEdit1.Mask.UseMaskAsDisplayFormat = True
+        Me.RepositoryItemTextEdit1.Name = "RepositoryItemTextEdit1"
+        '
+        'RepositoryItemCheckEdit2
+        '
+        Me.RepositoryItemCheckEdit2.AutoHeight = False
+        Me.RepositoryItemCheckEdit2.Name = "RepositoryItemCheckEdit2"
+        Me.RepositoryItemCheckEdit2.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.RepositoryItemCheckEdit2.ValueChecked = "*"
+        Me.RepositoryItemCheckEdit2.ValueUnchecked = Nothing
+        '
+        'RepositoryItemCheckEdit1
+        '
+        Me.RepositoryItemCheckEdit1.AutoHeight = False
+        Me.RepositoryItemCheckEdit1.Name = "RepositoryItemCheckEdit1"
+        Me.RepositoryItemCheckEdit1.NullStyle = DevExpress.XtraEditors.Controls.StyleIndeterminate.Unchecked
+        Me.RepositoryItemCheckEdit1.ValueChecked = "*"
+        Me.RepositoryItemCheckEdit1.ValueUnchecked = Nothing
+        '
+        'tbxDateformat
+        '
+        Me.tbxDateformat.AutoHeight = False
+        Me.tbxDateformat.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
+        Me.tbxDateformat.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.tbxDateformat.Mask.UseMaskAsDisplayFormat = True
+        Me.tbxDateformat.Name = "tbxDateformat"
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.Filter = "Image Files|*.jpg;*.gif;*.bmp;*.png;*.jpeg"
+        '
+        'BtnNoReport
+        '
+        Me.BtnNoReport.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.BtnNoReport.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnNoReport.Appearance.Options.UseFont = True
+        Me.BtnNoReport.Image = Global.BraroVio.My.Resources.Resources.FloppyColor24
+        Me.BtnNoReport.Location = New System.Drawing.Point(854, 172)
+        Me.BtnNoReport.LookAndFeel.SkinName = "iMaginary"
+        Me.BtnNoReport.Name = "BtnNoReport"
+        Me.BtnNoReport.Size = New System.Drawing.Size(126, 40)
+        Me.BtnNoReport.TabIndex = 123
+        Me.BtnNoReport.Text = "No Report"
+        '
+        'TextEdit1
+        '
+        Me.TextEdit1.EditValue = "หมวดทรัพย์สิน"
+        Me.TextEdit1.Location = New System.Drawing.Point(660, 52)
+        Me.TextEdit1.Name = "TextEdit1"
+        Me.TextEdit1.Properties.Appearance.BackColor = System.Drawing.Color.SteelBlue
+        Me.TextEdit1.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextEdit1.Properties.Appearance.ForeColor = System.Drawing.Color.White
+        Me.TextEdit1.Properties.Appearance.Options.UseBackColor = True
+        Me.TextEdit1.Properties.Appearance.Options.UseFont = True
+        Me.TextEdit1.Properties.Appearance.Options.UseForeColor = True
+        Me.TextEdit1.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextEdit1.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.TextEdit1.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.SteelBlue
+        Me.TextEdit1.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextEdit1.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.White
+        Me.TextEdit1.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.TextEdit1.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.TextEdit1.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.TextEdit1.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.TextEdit1.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.TextEdit1.Size = New System.Drawing.Size(114, 22)
+        Me.TextEdit1.TabIndex = 127
+        '
+        'LueDepartCode
+        '
+        Me.LueDepartCode.EnterMoveNextControl = True
+        Me.LueDepartCode.Location = New System.Drawing.Point(773, 73)
+        Me.LueDepartCode.Name = "LueDepartCode"
+        Me.LueDepartCode.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LueDepartCode.Properties.Appearance.Options.UseFont = True
+        Me.LueDepartCode.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.LueDepartCode.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("DEPARTMENT_ID", "ID", 20, DevExpress.Utils.FormatType.None, "", True, DevExpress.Utils.HorzAlignment.[Default], DevExpress.Data.ColumnSortOrder.None), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("DEPARTMENT_NAME", "Department", 120)})
+        Me.LueDepartCode.Properties.NullText = ""
+        Me.LueDepartCode.Size = New System.Drawing.Size(75, 22)
+        Me.LueDepartCode.TabIndex = 126
+        '
+        'LueAssetGroup
+        '
+        Me.LueAssetGroup.EnterMoveNextControl = True
+        Me.LueAssetGroup.Location = New System.Drawing.Point(660, 73)
+        Me.LueAssetGroup.Name = "LueAssetGroup"
+        Me.LueAssetGroup.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LueAssetGroup.Properties.Appearance.Options.UseFont = True
+        Me.LueAssetGroup.Properties.AutoSearchColumnIndex = 1
+        Me.LueAssetGroup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.LueAssetGroup.Properties.Columns.AddRange(New DevExpress.XtraEditors.Controls.LookUpColumnInfo() {New DevExpress.XtraEditors.Controls.LookUpColumnInfo("ASSET_GROUP", "Group", 70), New DevExpress.XtraEditors.Controls.LookUpColumnInfo("ASSET_GROUP_DESC", "Description", 150)})
+        Me.LueAssetGroup.Properties.NullText = ""
+        Me.LueAssetGroup.Properties.SearchMode = DevExpress.XtraEditors.Controls.SearchMode.AutoFilter
+        Me.LueAssetGroup.Size = New System.Drawing.Size(114, 22)
+        Me.LueAssetGroup.TabIndex = 125
+        '
+        'TextEdit2
+        '
+        Me.TextEdit2.EditValue = "แผนก"
+        Me.TextEdit2.Location = New System.Drawing.Point(773, 52)
+        Me.TextEdit2.Name = "TextEdit2"
+        Me.TextEdit2.Properties.Appearance.BackColor = System.Drawing.Color.SteelBlue
+        Me.TextEdit2.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextEdit2.Properties.Appearance.ForeColor = System.Drawing.Color.White
+        Me.TextEdit2.Properties.Appearance.Options.UseBackColor = True
+        Me.TextEdit2.Properties.Appearance.Options.UseFont = True
+        Me.TextEdit2.Properties.Appearance.Options.UseForeColor = True
+        Me.TextEdit2.Properties.Appearance.Options.UseTextOptions = True
+        Me.TextEdit2.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.TextEdit2.Properties.AppearanceDisabled.BackColor = System.Drawing.Color.SteelBlue
+        Me.TextEdit2.Properties.AppearanceDisabled.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextEdit2.Properties.AppearanceDisabled.ForeColor = System.Drawing.Color.White
+        Me.TextEdit2.Properties.AppearanceDisabled.Options.UseBackColor = True
+        Me.TextEdit2.Properties.AppearanceDisabled.Options.UseFont = True
+        Me.TextEdit2.Properties.AppearanceDisabled.Options.UseForeColor = True
+        Me.TextEdit2.Properties.AppearanceDisabled.Options.UseTextOptions = True
+        Me.TextEdit2.Properties.AppearanceDisabled.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
+        Me.TextEdit2.Size = New System.Drawing.Size(75, 22)
+        Me.TextEdit2.TabIndex = 128
+        '
+        'rdoFixAsset
+        '
+        Me.rdoFixAsset.EditValue = "F"
+        Me.rdoFixAsset.Location = New System.Drawing.Point(401, 60)
+        Me.rdoFixAsset.Name = "rdoFixAsset"
+        Me.rdoFixAsset.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem("F", "Fixed Asset"), New DevExpress.XtraEditors.Controls.RadioGroupItem("C", "Factory-Office Supply")})
+        Me.rdoFixAsset.Size = New System.Drawing.Size(253, 32)
+        Me.rdoFixAsset.TabIndex = 129
+        '
+        'CboAssetType1
+        '
+        Me.CboAssetType1.AssetType = Nothing
+        Me.CboAssetType1.Location = New System.Drawing.Point(12, 60)
+        Me.CboAssetType1.Name = "CboAssetType1"
+        Me.CboAssetType1.Size = New System.Drawing.Size(383, 32)
+        Me.CboAssetType1.TabIndex = 0
+        '
+        'AS008
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(992, 638)
+        Me.Controls.Add(Me.CboAssetType1)
+        Me.Controls.Add(Me.rdoFixAsset)
+        Me.Controls.Add(Me.TextEdit1)
+        Me.Controls.Add(Me.LueDepartCode)
+        Me.Controls.Add(Me.LueAssetGroup)
+        Me.Controls.Add(Me.TextEdit2)
+        Me.Controls.Add(Me.BtnNoReport)
+        Me.Controls.Add(Me.BtnReport)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Name = "AS008"
+        Me.Text = "AS008"
+        CType(Me.ResCheck, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BandedGridView1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GridControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataTable1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PanelControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelControl1.ResumeLayout(False)
+        Me.PanelControl1.PerformLayout()
+        CType(Me.RepositoryItemTextEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemTextEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemCheckEdit1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbxDateformat, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit1.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LueDepartCode.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LueAssetGroup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextEdit2.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.rdoFixAsset.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents DataColumn31 As System.Data.DataColumn
+    Friend WithEvents LblHeader As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents DataColumn30 As System.Data.DataColumn
+    Friend WithEvents DataColumn32 As System.Data.DataColumn
+    Friend WithEvents DataColumn27 As System.Data.DataColumn
+    Friend WithEvents DataColumn29 As System.Data.DataColumn
+    Friend WithEvents DataColumn33 As System.Data.DataColumn
+    Friend WithEvents DataColumn28 As System.Data.DataColumn
+    Friend WithEvents DataColumn34 As System.Data.DataColumn
+    Friend WithEvents colASSET_CODE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents DataColumn35 As System.Data.DataColumn
+    Friend WithEvents colAC_CODE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents GridBand1 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents colDEPARTMENT_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPURCHASE_CODE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colDESCRIPTION As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colMODEL As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colQTY As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPRICE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colREF As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colREMARK As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colBUY_DATE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colLIFE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colEXPIRE_DATE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colBEGIN_DATE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colEND_DATE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colLOCATION As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colDESTROY_FLAG As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents ResCheck As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents colDESTROY_NO As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colEMP_CODE As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colEMP_NAME As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colREPORT_DP_FLAG As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colCANCEL_FLAG As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colDELETE_FLAG As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colTRANS_FLAG As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colUSER_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colUPDATE_TIME As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents DataColumn36 As System.Data.DataColumn
+    Friend WithEvents GridBand2 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents DataColumn26 As System.Data.DataColumn
+    Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DataSet1 As System.Data.DataSet
+    Friend WithEvents DataTable1 As System.Data.DataTable
+    Friend WithEvents DataColumn1 As System.Data.DataColumn
+    Friend WithEvents DataColumn2 As System.Data.DataColumn
+    Friend WithEvents DataColumn3 As System.Data.DataColumn
+    Friend WithEvents DataColumn4 As System.Data.DataColumn
+    Friend WithEvents DataColumn5 As System.Data.DataColumn
+    Friend WithEvents DataColumn6 As System.Data.DataColumn
+    Friend WithEvents DataColumn7 As System.Data.DataColumn
+    Friend WithEvents DataColumn8 As System.Data.DataColumn
+    Friend WithEvents DataColumn9 As System.Data.DataColumn
+    Friend WithEvents DataColumn10 As System.Data.DataColumn
+    Friend WithEvents DataColumn11 As System.Data.DataColumn
+    Friend WithEvents DataColumn12 As System.Data.DataColumn
+    Friend WithEvents DataColumn13 As System.Data.DataColumn
+    Friend WithEvents DataColumn14 As System.Data.DataColumn
+    Friend WithEvents DataColumn15 As System.Data.DataColumn
+    Friend WithEvents DataColumn16 As System.Data.DataColumn
+    Friend WithEvents DataColumn17 As System.Data.DataColumn
+    Friend WithEvents DataColumn18 As System.Data.DataColumn
+    Friend WithEvents DataColumn19 As System.Data.DataColumn
+    Friend WithEvents DataColumn20 As System.Data.DataColumn
+    Friend WithEvents DataColumn21 As System.Data.DataColumn
+    Friend WithEvents DataColumn22 As System.Data.DataColumn
+    Friend WithEvents DataColumn23 As System.Data.DataColumn
+    Friend WithEvents DataColumn24 As System.Data.DataColumn
+    Friend WithEvents DataColumn25 As System.Data.DataColumn
+    Friend WithEvents BtnReport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemCheckEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemCheckEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents tbxDateformat As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents BtnNoReport As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LueDepartCode As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents LueAssetGroup As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TextEdit2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents rdoFixAsset As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents CboAssetType1 As BraroVio.CboAssetType
+End Class
