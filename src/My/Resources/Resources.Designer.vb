@@ -236,6 +236,13 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property TaldeTro() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("TaldeTro", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
         Friend ReadOnly Property viewmag20() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("viewmag20", resourceCulture)

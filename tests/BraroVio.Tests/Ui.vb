@@ -1,0 +1,87 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one long-lived UI thread, and answers every message box shown meanwhile,
+''' recording its text, so that no modal box hangs a test.
+''' </summary>
+Public Module Ui
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private ReadOnly UiThread As Thread = StartThread()
+    Public ReadOnly Messages As New List(Of String)
+
+    Private Function StartThread() As Thread
+        Dim t As New Thread(Sub()
+                                For Each a As Action In Work.GetConsumingEnumerable()
+                                    a()
+                                Next
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Runs the action on the UI thread with the message-box helper running, and rethrows its failure.</summary>
+    Public Sub Run(ByVal action As Action)
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim
+        Work.Add(Sub()
+                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                     AddHandler timer.Tick, AddressOf AnswerMessageBoxes
+                     timer.Start()
+                     Try
+                         action()
+                     Catch ex As Exception
+                         failure = ex
+                     Finally
+                         timer.Stop()
+                         timer.Dispose()
+                         done.Set()
+                     End Try
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromSeconds(120)) Then Throw New TimeoutException("UI action did not finish")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Lets the UI thread handle pending events for a while, so timers and posted work run.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 300)
+        Dim until As DateTime = DateTime.Now.AddMilliseconds(milliseconds)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                SyncLock Messages
+                    Messages.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                End SyncLock
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Closes every open form of type T from a timer, as a user would close a modal dialog.</summary>
+    Public Function CloseWhenShown(Of T As Form)(ByVal before As Action(Of T)) As System.Windows.Forms.Timer
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As T In Application.OpenForms.OfType(Of T).ToList()
+                                       timer.Stop()
+                                       If before IsNot Nothing Then before(f)
+                                       f.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    Public Sub ClearMessages()
+        SyncLock Messages
+            Messages.Clear()
+        End SyncLock
+    End Sub
+End Module
