@@ -2,6 +2,7 @@
 # Builds the program and starts it (under xvfb-run when no display is set).
 set -e
 cd "$(dirname "$0")"
+bash db/start.sh
 dotnet build src/BraroVio.vbproj -nologo -v q
 cd src/bin/Debug/net48
 if [ -z "$DISPLAY" ]; then

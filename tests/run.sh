@@ -3,12 +3,14 @@
 # Ends with the line "N passed, N failed"; exits non-zero when a test fails.
 set -e
 cd "$(dirname "$0")/.."
+bash db/start.sh
 dotnet build tests/BraroVio.Tests/BraroVio.Tests.vbproj -nologo -v q
 OUT=tests/BraroVio.Tests/bin/Debug/net48
 RUNNER=$(find "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console" -path "*tools/net472/xunit.console.exe" | head -1)
 XVFB=()
 [ -z "$DISPLAY" ] && XVFB=(xvfb-run -a -s "-screen 0 1024x768x24")
 set +e
+rm -f "$OUT/results.xml"
 (cd "$OUT" && MONO_IOMAP=all "${XVFB[@]}" mono "$RUNNER" BraroVio.Tests.dll -parallel none -noshadow -xml results.xml)
 python3 - "$OUT/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET

@@ -46,7 +46,10 @@ Public Class StartTests
                    f.inipath = ini
                    f.Show()
                    f.listServer.SelectedIndex = 1
-                   Dim t = Ui.CloseWhenShown(Of loginForm)(Sub(l) loginShown = True)
+                   Dim t = Ui.WhenShown(Of loginForm)(Sub(l)
+                                                          loginShown = True
+                                                          l.Close()
+                                                      End Sub)
                    f.btnSelect.PerformClick()
                    t.Dispose()
                    f.Close()

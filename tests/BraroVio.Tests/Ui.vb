@@ -65,15 +65,14 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Closes every open form of type T from a timer, as a user would close a modal dialog.</summary>
-    Public Function CloseWhenShown(Of T As Form)(ByVal before As Action(Of T)) As System.Windows.Forms.Timer
+    ''' <summary>Acts once on the first visible form of type T, as a user would on a modal dialog.</summary>
+    Public Function WhenShown(Of T As Form)(ByVal act As Action(Of T)) As System.Windows.Forms.Timer
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler timer.Tick, Sub()
-                                   For Each f As T In Application.OpenForms.OfType(Of T).ToList()
-                                       timer.Stop()
-                                       If before IsNot Nothing Then before(f)
-                                       f.Close()
-                                   Next
+                                   Dim f As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   act(f)
                                End Sub
         timer.Start()
         Return timer
