@@ -132,7 +132,7 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
         Public Property TextAlignment As StringAlignment
         Protected Overrides Function CreateToolStripItem() As ToolStripItem
-            Return New ToolStripStatusLabel With {.Spring = True, .TextAlign = ContentAlignment.MiddleLeft}
+            Return New ToolStripStatusLabel With {.TextAlign = ContentAlignment.MiddleLeft}
         End Function
     End Class
 
@@ -202,6 +202,9 @@ Namespace DevExpress.XtraBars
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             Dim host As Form = TryCast(Form, Form)
             If host Is Nothing Then Return
+            ' Mono leaves a form disabled when a modal dialog ran while it was hidden (MainMenu's
+            ' server and login dialogs); Windows enables it again once the dialog ends.
+            AddHandler host.VisibleChanged, Sub() If host.Visible AndAlso Not host.Modal Then host.Enabled = True
             If StatusBar IsNot Nothing Then
                 Dim status As New StatusStrip
                 Bar.AddLinks(status.Items, StatusBar.LinksPersistInfo)

@@ -92,10 +92,17 @@ Namespace DevExpress.XtraGrid
                 Return _dataSource
             End Get
             Set(ByVal value As Object)
+                If TypeOf _dataSource Is DataSet Then RemoveHandler CType(_dataSource, DataSet).Tables.CollectionChanged, AddressOf OnTablesChanged
                 _dataSource = value
+                ' A DataSet still initialising adds its tables later: bind when they arrive.
+                If TypeOf value Is DataSet Then AddHandler CType(value, DataSet).Tables.CollectionChanged, AddressOf OnTablesChanged
                 Rebind()
             End Set
         End Property
+
+        Private Sub OnTablesChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            Rebind()
+        End Sub
 
         Public Property DataMember As String
             Get

@@ -11,6 +11,8 @@ Module Program
     Public PgBase As String = "Host=127.0.0.1;Username=postgres"
 
     Sub Main(ByVal args As String())
+        ' varchar values travel in code page 874 (see Tds.Collation).
+        System.Text.Encoding.RegisterProvider(System.Text.CodePagesEncodingProvider.Instance)
         Dim port As Integer = If(args.Length > 0, CInt(args(0)), 14330)
         If args.Length > 1 Then PgBase = args(1)
         Dim listener As New TcpListener(IPAddress.Loopback, port)

@@ -38,7 +38,7 @@ Public Class LoginTests
     End Sub
 
     ''' <summary>The program's start: server dialog, login, then the main window's status bar and menus.</summary>
-    Private Function StartAs(ByVal id As String, ByVal password As String) As MainMenu
+    Public Shared Function StartAs(ByVal id As String, ByVal password As String, Optional ByVal asProgram As Boolean = False) As MainMenu
         Dim menu As MainMenu = Nothing
         Ui.Run(Sub()
                    Dim chooseServer = Ui.WhenShown(Of selectServerForm)(Sub(server)
@@ -50,7 +50,8 @@ Public Class LoginTests
                                                               login.TbxPassword.Text = password
                                                               login.BtnLogin.PerformClick()
                                                           End Sub)
-                   menu = New MainMenu
+                   ' The program's main window is the default instance, which its screens re-enable items on.
+                   menu = If(asProgram, Global.BraroVio.My.MyProject.Forms.MainMenu, New MainMenu)
                    menu.Show()
                    chooseServer.Dispose()
                    enterPassword.Dispose()
@@ -82,7 +83,7 @@ Public Class LoginTests
         Dim readOnly60 As MainMenu = StartAs("READ60", "pw")
         Dim user70 As MainMenu = StartAs("USER70", "pw")
         Ui.Run(Sub()
-                   Assert.StartsWith("User ID : ADMIN50, Database : asset_account, Server : 127.0.0.1", admin.BarInfo.Caption)
+                   Assert.Equal("User ID : ADMIN50, Database : asset_account, Server : 127.0.0.1,14330, Version : 1.0.0.0", admin.BarInfo.Caption)
                    Assert.True(MenuItem(admin, "mnuAS001").Enabled)
                    Assert.True(MenuItem(admin, "BarDepre").Enabled)
                    Assert.False(MenuItem(readOnly60, "mnuAS001").Enabled)

@@ -24,6 +24,10 @@ Public Module Ui
 
     ''' <summary>Runs the action on the UI thread with the message-box helper running, and rethrows its failure.</summary>
     Public Sub Run(ByVal action As Action)
+        If Thread.CurrentThread Is UiThread Then
+            action()
+            Return
+        End If
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim
         Work.Add(Sub()

@@ -1,0 +1,50 @@
+''' <summary>Drives the program as a user does: logs in, opens screens from the menu, types into grids.</summary>
+Public Module Screens
+    Private Menu As MainMenu
+
+    ''' <summary>The main window after an administrator's login, shared by the screen tests.</summary>
+    Public Function LoggedInMenu() As MainMenu
+        If Menu Is Nothing OrElse Menu.IsDisposed Then
+            AddUser("SCREENS", "pw", "50", "*")
+            Menu = LoginTests.StartAs("SCREENS", "pw", True)
+        End If
+        Return Menu
+    End Function
+
+    ''' <summary>Clicks a menu item (on the UI thread) and returns the screen it opened.</summary>
+    Public Function OpenFromMenu(Of T As Form)(ByVal itemName As String) As T
+        Dim m As MainMenu = LoggedInMenu()
+        LoginTests.FindItem(m.MainMenuStrip.Items, itemName).PerformClick()
+        Pump()
+        Return m.MdiChildren.OfType(Of T).Last()
+    End Function
+
+    Public Function GridOf(ByVal grid As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView).First()
+    End Function
+
+    Public Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal button As String)
+        grid.EmbeddedNavigator.Controls.OfType(Of Button).First(Function(b) b.Name = button).PerformClick()
+    End Sub
+
+    ''' <summary>Types a value into a cell of the grid's focused row, as editing the cell does.</summary>
+    Public Sub TypeInCell(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal column As String, ByVal value As Object)
+        Dim dgv As DataGridView = GridOf(grid)
+        Dim col As DataGridViewColumn = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) String.Equals(c.DataPropertyName, column, StringComparison.OrdinalIgnoreCase))
+        dgv.CurrentCell = dgv.Rows(dgv.CurrentCell.RowIndex).Cells(col.Index)
+        dgv.BeginEdit(True)
+        If TypeOf dgv.EditingControl Is TextBox Then
+            dgv.EditingControl.Text = CStr(value)
+            dgv.NotifyCurrentCellDirty(True)
+        Else
+            dgv.CurrentCell.Value = value
+        End If
+        dgv.EndEdit()
+    End Sub
+
+    ''' <summary>Clicks a button after moving the focus to it, as a mouse click does.</summary>
+    Public Sub Click(ByVal button As Button)
+        button.Select()
+        button.PerformClick()
+    End Sub
+End Module
