@@ -152,10 +152,11 @@ Namespace DevExpress.XtraGrid
             Rebind()
         End Sub
 
-        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        ''' <summary>Leaving the grid ends the edit of its row; a row that fails ValidateRow keeps the focus.</summary>
+        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
             Dim view As ColumnView = TryCast(_mainView, ColumnView)
-            If view IsNot Nothing Then view.CommitRow()
-            MyBase.OnLeave(e)
+            If view IsNot Nothing AndAlso Not view.CommitRow() Then e.Cancel = True
+            MyBase.OnValidating(e)
         End Sub
     End Class
 End Namespace
@@ -281,6 +282,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _view As DataView
         Private _focused As Integer = InvalidRowHandle
         Private _binding As Boolean
+        Private _committing As Boolean
         Private ReadOnly _shownColumns As New List(Of GridColumn)
 
         Public ReadOnly Property Columns As New GridColumnCollection
@@ -382,6 +384,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub ClampFocus()
+            If _committing Then Return
             Dim count As Integer = RowCount
             Dim target As Integer = _focused
             If _focused = NewItemRowHandle AndAlso NewRowView() IsNot Nothing Then Return
@@ -449,7 +452,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each drv As DataRowView In _view
                 If drv.IsNew OrElse drv.IsEdit Then
                     If Not IsRowValid(drv) Then Return False
-                    drv.EndEdit()
+                    Dim wasAdded As Boolean = drv.IsNew AndAlso _focused = NewItemRowHandle
+                    _committing = True
+                    Try
+                        drv.EndEdit()
+                    Finally
+                        _committing = False
+                    End Try
+                    ' The added row now has a handle of its own.
+                    If wasAdded Then
+                        For i As Integer = 0 To _view.Count - 1
+                            If _view(i).Row Is drv.Row Then SetFocus(i)
+                        Next
+                    End If
+                    Exit For
                 End If
             Next
             Return True

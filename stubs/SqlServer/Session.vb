@@ -18,6 +18,14 @@ Public Class Session
         Public Value As Object
     End Class
 
+    ''' <summary>A NULL parameter keeps the kind SqlClient declared for it.</summary>
+    Private Class TypedNull
+        Public ReadOnly Kind As NpgsqlTypes.NpgsqlDbType
+        Public Sub New(ByVal kind As NpgsqlTypes.NpgsqlDbType)
+            Me.Kind = kind
+        End Sub
+    End Class
+
     Public Sub New(ByVal c As TcpClient)
         Client = c
     End Sub
@@ -224,9 +232,10 @@ Public Class Session
                 Dim isText As Boolean = type <> &HA5 AndAlso type <> &HAD
                 If isText Then r.ReadBytes(5)
                 Dim bytes As Byte()
+                Dim nullOfKind As New TypedNull(If(isText, NpgsqlTypes.NpgsqlDbType.Text, NpgsqlTypes.NpgsqlDbType.Bytea))
                 If maxLen = &HFFFF Then
                     Dim total As ULong = r.ReadUInt64()
-                    If total = ULong.MaxValue Then Return DBNull.Value
+                    If total = ULong.MaxValue Then Return nullOfKind
                     Dim ms As New MemoryStream
                     Do
                         Dim chunk As Integer = r.ReadInt32()
@@ -236,7 +245,7 @@ Public Class Session
                     bytes = ms.ToArray()
                 Else
                     Dim len As Integer = r.ReadUInt16()
-                    If len = &HFFFF Then Return DBNull.Value
+                    If len = &HFFFF Then Return nullOfKind
                     bytes = r.ReadBytes(len)
                 End If
                 If Not isText Then Return bytes
@@ -245,7 +254,7 @@ Public Class Session
                 r.ReadInt32()
                 If type <> &H22 Then r.ReadBytes(5)
                 Dim len As Integer = r.ReadInt32()
-                If len = -1 Then Return DBNull.Value
+                If len = -1 Then Return New TypedNull(If(type = &H22, NpgsqlTypes.NpgsqlDbType.Bytea, NpgsqlTypes.NpgsqlDbType.Text))
                 Dim bytes As Byte() = r.ReadBytes(len)
                 If type = &H22 Then Return bytes
                 Return If(type = &H63, Encoding.Unicode.GetString(bytes), Encoding.GetEncoding(874).GetString(bytes))
@@ -266,8 +275,13 @@ Public Class Session
             If cmd.Parameters.Contains(name) Then Continue For
             Dim value As Object = p.Value
             If TypeOf value Is Long AndAlso CLng(value) >= Integer.MinValue AndAlso CLng(value) <= Integer.MaxValue Then value = CInt(value)
-            Dim np As New NpgsqlParameter(name, value)
-            If TypeOf value Is String OrElse IsDBNull(value) Then np.NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Text
+            Dim np As NpgsqlParameter
+            If TypeOf value Is TypedNull Then
+                np = New NpgsqlParameter(name, CType(value, TypedNull).Kind) With {.Value = DBNull.Value}
+            Else
+                np = New NpgsqlParameter(name, value)
+            End If
+            If TypeOf value Is String Then np.NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Text
             If TypeOf value Is DateTime Then np.NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Timestamp
             cmd.Parameters.Add(np)
         Next

@@ -29,3 +29,56 @@ Public Class ReferenceScreenTests
         Assert.Equal("new", Exec("select LOCATION_NAME from AS_ASSET_LOCATION where LOCATION_ID = 'LOC3'"))
     End Sub
 End Class
+
+<Collection("UI")>
+Public Class ReferenceScreenMoreTests
+    <Fact>
+    Public Sub DepartmentWithoutCodeIsRefusedWithItsMessage()
+        Exec("delete AS_ASSET_DEPARTMENT where DEPARTMENT_ID like 'DEP%'")
+        Ui.ClearMessages()
+        Ui.Run(Sub()
+                   Dim f As AS010 = OpenFromMenu(Of AS010)("mnuAS010")
+                   ClickNavigator(f.GridControl1, "Append")
+                   TypeInCell(f.GridControl1, "DEPARTMENT_NAME", "no code")
+                   Click(f.BtnSave)
+                   TypeInCell(f.GridControl1, "DEPARTMENT_ID", "DEP1")
+                   Click(f.BtnSave)
+                   f.Close()
+               End Sub)
+        Assert.Equal("รหัสแผนก ห้ามเป็นค่าว่าง ", Ui.Messages.First())
+        Assert.Equal("no code", Exec("select DEPARTMENT_NAME from AS_ASSET_DEPARTMENT where DEPARTMENT_ID = 'DEP1'"))
+    End Sub
+
+    <Fact>
+    Public Sub AssetGroupsListByTypeAndKeepTheirPhoto()
+        Exec("delete AS_ASSET_GROUP where ASSET_GROUP like 'TG%'")
+        Ui.ClearMessages()
+        Exec("insert into AS_ASSET_GROUP (ASSET_TYPE, ASSET_GROUP, ASSET_GROUP_DESC) values ('1', 'TG000001', 'type one'), ('2', 'TG000002', 'type two')")
+        Dim photo As String = IO.Path.Combine(IO.Path.GetTempPath(), "group-photo.png")
+        Using bmp As New Drawing.Bitmap(1600, 1200)
+            bmp.Save(photo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Dim shownForType1, shownForType2 As String()
+        Ui.Run(Sub()
+                   Dim f As AS001 = OpenFromMenu(Of AS001)("mnuAS001")
+                   shownForType1 = f.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_GROUP").ToString).Where(Function(g) g.StartsWith("TG")).ToArray()
+                   f.CboAssetType1.AssetType = "2"
+                   shownForType2 = f.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_GROUP").ToString).Where(Function(g) g.StartsWith("TG")).ToArray()
+                   ClickNavigator(f.GridControl1, "Append")
+                   TypeInCell(f.GridControl1, "ASSET_GROUP", "TG000003")
+                   TypeInCell(f.GridControl1, "ASSET_GROUP_DESC", "new group")
+                   Dim answer = Ui.ChooseFileWhenAsked(photo)
+                   Click(f.ImageBox1.BtnOpen)
+                   answer.Dispose()
+                   Click(f.BtnSave)
+                   f.Close()
+               End Sub)
+        Assert.Equal(New String() {"TG000001"}, shownForType1)
+        Assert.Equal(New String() {"TG000002"}, shownForType2)
+        Assert.Equal("new group", Exec("select ASSET_GROUP_DESC from AS_ASSET_GROUP where ASSET_TYPE = '2' and ASSET_GROUP = 'TG000003'"))
+        Dim stored As Byte() = Exec("select PHOTO_ASSET from AS_ASSET_GROUP where ASSET_GROUP = 'TG000003'")
+        Using img As Drawing.Image = Drawing.Image.FromStream(New IO.MemoryStream(stored))
+            Assert.Equal(New Drawing.Size(800, 600), img.Size)
+        End Using
+    End Sub
+End Class

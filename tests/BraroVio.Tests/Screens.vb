@@ -42,9 +42,13 @@ Public Module Screens
         dgv.EndEdit()
     End Sub
 
-    ''' <summary>Clicks a button after moving the focus to it, as a mouse click does.</summary>
+    ''' <summary>Clicks a button as the mouse does: the focus moves to it first, and a control that refuses to let it go cancels the click.</summary>
     Public Sub Click(ByVal button As Button)
         button.Select()
-        button.PerformClick()
+        Dim active As Control = button.FindForm().ActiveControl
+        While TypeOf active Is ContainerControl AndAlso CType(active, ContainerControl).ActiveControl IsNot Nothing
+            active = CType(active, ContainerControl).ActiveControl
+        End While
+        If active Is button Then button.PerformClick()
     End Sub
 End Module

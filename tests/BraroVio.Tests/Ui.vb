@@ -82,6 +82,20 @@ Public Module Ui
         Return timer
     End Function
 
+    ''' <summary>Chooses a file in the next file dialog: types its path and presses Open.</summary>
+    Public Function ChooseFileWhenAsked(ByVal path As String) As System.Windows.Forms.Timer
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible)
+                                   If dialog Is Nothing Then Return
+                                   timer.Stop()
+                                   dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                                   dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
     Public Sub ClearMessages()
         SyncLock Messages
             Messages.Clear()
