@@ -98,3 +98,28 @@ Public Class LoginTests
                End Sub)
     End Sub
 End Class
+
+<Collection("UI")>
+Public Class MainWindowTests
+    <Fact>
+    Public Sub HelpWithoutTheManualShowsTheError()
+        Ui.ClearMessages()
+        Ui.Run(Sub() LoginTests.FindItem(LoggedInMenu.MainMenuStrip.Items, "mnuHelp").PerformClick())
+        Assert.Equal(1, Ui.Messages.Count)
+    End Sub
+
+    <Fact>
+    Public Sub WindowsMenuListsTheOpenScreens()
+        Dim listed As String() = Nothing
+        Ui.Run(Sub()
+                   Dim f As AS010 = OpenFromMenu(Of AS010)("mnuAS010")
+                   Dim windows As ToolStripMenuItem = CType(LoginTests.FindItem(LoggedInMenu.MainMenuStrip.Items, "BarMdiChildrenListItem1"), ToolStripMenuItem)
+                   windows.ShowDropDown()
+                   Pump()
+                   listed = windows.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray()
+                   windows.HideDropDown()
+                   f.Close()
+               End Sub)
+        Assert.Contains(listed, Function(t) t.Contains("AS010"))
+    End Sub
+End Class

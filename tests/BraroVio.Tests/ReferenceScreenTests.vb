@@ -81,4 +81,28 @@ Public Class ReferenceScreenMoreTests
             Assert.Equal(New Drawing.Size(800, 600), img.Size)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ClickingAGroupInTheSortedGridShowsItsOwnPhoto()
+        Dim png As New IO.MemoryStream
+        Using bmp As New Drawing.Bitmap(40, 30)
+            bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Exec("delete AS_ASSET_GROUP where ASSET_GROUP like 'TP%'")
+        Exec("insert into AS_ASSET_GROUP (ASSET_TYPE, ASSET_GROUP, ASSET_GROUP_DESC, PHOTO_ASSET) values ('3', 'TP000001', 'with photo', @p0), ('3', 'TP000002', 'without', null)", png.ToArray())
+        Dim withPhoto, without As Drawing.Image
+        Ui.Run(Sub()
+                   Dim f As AS001 = OpenFromMenu(Of AS001)("mnuAS001")
+                   f.CboAssetType1.AssetType = "3"
+                   Dim dgv As DataGridView = GridOf(f.GridControl1)
+                   dgv.Sort(dgv.Columns("colASSET_GROUP"), System.ComponentModel.ListSortDirection.Descending)
+                   dgv.CurrentCell = dgv.Rows(1).Cells(0)
+                   withPhoto = f.ImageBox1.Image
+                   dgv.CurrentCell = dgv.Rows(0).Cells(0)
+                   without = f.ImageBox1.Image
+                   f.Close()
+               End Sub)
+        Assert.Equal(New Drawing.Size(40, 30), withPhoto.Size)
+        Assert.Null(without)
+    End Sub
 End Class
