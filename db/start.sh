@@ -19,7 +19,7 @@ fi
 for db in $(grep -E '^DATABASE_(ACCOUNT|FACTORY)=' src/CFG_MULTISERVER.INI | cut -d= -f2 | tr -d '\r' | sort -u); do
   psql -h 127.0.0.1 -p $PGPORT -U postgres -tAc "select 1 from pg_database where datname='$db'" | grep -q 1 ||
     psql -h 127.0.0.1 -p $PGPORT -U postgres -qc "create database $db"
-  for f in db/*.sql; do psql -h 127.0.0.1 -p $PGPORT -U postgres -d $db -q -v ON_ERROR_STOP=1 -c "set client_min_messages=warning" -f "$f" >/dev/null; done
+  for f in db/schema.sql $(ls db/*.sql | grep -v /schema.sql); do psql -h 127.0.0.1 -p $PGPORT -U postgres -d $db -q -v ON_ERROR_STOP=1 -c "set client_min_messages=warning" -f "$f" >/dev/null; done
 done
 if ! (exec 3<>/dev/tcp/127.0.0.1/14330) 2>/dev/null; then
   dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q >/dev/null

@@ -61,6 +61,7 @@ Public Class Session
         Try
             work(w)
         Catch ex As Exception
+            If Not TypeOf ex Is PostgresException Then Console.Error.WriteLine(ex.ToString)
             body.SetLength(0)
             ErrorToken(w, If(TypeOf ex Is PostgresException, CType(ex, PostgresException).MessageText, ex.Message))
             Done(w, &HFD, &H2, 0)
@@ -344,7 +345,24 @@ Public Class Session
         Dim fn As String = procName.ToLowerInvariant()
         Dim inputs As List(Of Param) = params.Where(Function(p) Not p.Output).ToList()
         Dim outputs As List(Of Param) = params.Where(Function(p) p.Output).ToList()
-        Dim args As String = String.Join(", ", inputs.Select(Function(p) p.Name.TrimStart("@"c).ToLowerInvariant() & " => @" & p.Name.TrimStart("@"c)))
+        ' Each argument is cast to the type the function declares, as SQL Server converts a
+        ' parameter to the procedure's declared type.
+        Dim declared As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Using info As New NpgsqlCommand("select p.parameter_name, p.data_type from information_schema.parameters p " &
+                                        "join information_schema.routines r on r.specific_name = p.specific_name " &
+                                        "where r.routine_name = @n and p.parameter_mode = 'IN'", Pg)
+            info.Parameters.AddWithValue("n", fn)
+            Using r As NpgsqlDataReader = info.ExecuteReader()
+                While r.Read()
+                    If Not r.IsDBNull(0) Then declared(r.GetString(0)) = r.GetString(1)
+                End While
+            End Using
+        End Using
+        Dim args As String = String.Join(", ", inputs.Select(Function(p)
+                                                                  Dim name As String = p.Name.TrimStart("@"c)
+                                                                  Dim cast As String = If(declared.ContainsKey(name), "::" & declared(name), "")
+                                                                  Return name.ToLowerInvariant() & " => @" & name & cast
+                                                              End Function))
         Dim returnsVoid As Boolean
         Using check As New NpgsqlCommand("select p.prorettype = 'void'::regtype from pg_proc p where p.proname = @n limit 1", Pg)
             check.Parameters.AddWithValue("n", fn)

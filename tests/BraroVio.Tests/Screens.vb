@@ -51,4 +51,17 @@ Public Module Screens
         End While
         If active Is button Then button.PerformClick()
     End Sub
+
+    ''' <summary>Types into a box and leaves it for the next control, as Tab does.</summary>
+    Public Sub TypeAndLeave(ByVal box As Control, ByVal text As String)
+        box.Select()
+        box.Text = text
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    ''' <summary>Chooses a value in a look-up while it has the focus, as a user does.</summary>
+    Public Sub Choose(ByVal lookUp As DevExpress.XtraEditors.LookUpEdit, ByVal value As String)
+        lookUp.Select()
+        lookUp.EditValue = value
+    End Sub
 End Module

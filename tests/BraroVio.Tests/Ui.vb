@@ -9,6 +9,8 @@ Public Module Ui
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly UiThread As Thread = StartThread()
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The button the helper presses on a message box that asks; otherwise it is closed.</summary>
+    Public Answer As DialogResult = DialogResult.None
 
     Private Function StartThread() As Thread
         Dim t As New Thread(Sub()
@@ -64,7 +66,7 @@ Public Module Ui
                 SyncLock Messages
                     Messages.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
                 End SyncLock
-                f.Close()
+                If Answer <> DialogResult.None Then f.DialogResult = Answer Else f.Close()
             End If
         Next
     End Sub
@@ -96,7 +98,16 @@ Public Module Ui
         Return timer
     End Function
 
+    ''' <summary>Clicks a row of a grid with the mouse.</summary>
+    Public Sub ClickCell(ByVal dgv As DataGridView, ByVal row As Integer)
+        Dim r As Drawing.Rectangle = dgv.GetCellDisplayRectangle(0, row, False)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0)
+        Dim raise = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        raise.Invoke(dgv, New Object() {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     Public Sub ClearMessages()
+        Answer = DialogResult.None
         SyncLock Messages
             Messages.Clear()
         End SyncLock
