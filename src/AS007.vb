@@ -277,7 +277,7 @@ Public Class AS007
         End Try
     End Sub
     Private Sub AS007_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
+        MainMenu.mnuAS007.Enabled = True
     End Sub
 
     Private Sub AS007_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

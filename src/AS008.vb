@@ -126,7 +126,7 @@ Public Class AS008
     End Sub
 
     Private Sub AS008_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-
+        MainMenu.mnuAS008.Enabled = True
     End Sub
 
     Private Sub AS008_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -39,6 +39,8 @@ Partial Class MainMenu
         Me.mnuAS006 = New DevExpress.XtraBars.BarButtonItem
         Me.mnuAS009 = New DevExpress.XtraBars.BarButtonItem
         Me.mnuAS010 = New DevExpress.XtraBars.BarButtonItem
+        Me.mnuAS007 = New DevExpress.XtraBars.BarButtonItem
+        Me.mnuAS008 = New DevExpress.XtraBars.BarButtonItem
         Me.mnuExit = New DevExpress.XtraBars.BarButtonItem
         Me.BarDepre = New DevExpress.XtraBars.BarSubItem
         Me.mnuDP001 = New DevExpress.XtraBars.BarButtonItem
@@ -114,6 +116,7 @@ Partial Class MainMenu
         Me.BarManager1.Form = Me
         Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.BarMain, Me.mnuA001, Me.BarInfo, Me.mnuA002, Me.BarDepre, Me.mnuDP001, Me.mnuDP002, Me.mnuAS001, Me.mnuAS002, Me.mnuDP003, Me.mnuAS003, Me.BarCheck, Me.mnuASC01, Me.mnuASC02, Me.mnuASC03, Me.mnuASC04, Me.mnuASC05, Me.BarReport, Me.BarSubItem5, Me.BarSubItem6, Me.mnuASR01, Me.BarButtonItem1, Me.BarSubItem7, Me.mnuASR02, Me.mnuASR03, Me.mnuDSR01, Me.mnuDSR02, Me.mnuDSR03, Me.mnuDSR04, Me.mnuRSR01, Me.mnuAS004, Me.mnuAS005, Me.mnuDP004, Me.mnuExit, Me.BarMdiChildrenListItem1, Me.mnuASR04, Me.mnuHelp, Me.mnuASR05, Me.mnuAS006, Me.BarUtility, Me.mnuSP001, Me.mnuAS009, Me.mnuDP005, Me.mnuAS010})
         Me.BarManager1.MainMenu = Me.Bar4
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.mnuAS007, Me.mnuAS008})
         Me.BarManager1.MaxItemId = 44
         Me.BarManager1.StatusBar = Me.Bar5
         '
@@ -134,7 +137,7 @@ Partial Class MainMenu
         '
         Me.BarMain.Caption = "Main Program"
         Me.BarMain.Id = 0
-        Me.BarMain.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.mnuA001), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuA002), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS001, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS002), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS003), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS004), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS005), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS006), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS009), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS010), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuExit, True)})
+        Me.BarMain.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.mnuA001), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuA002), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS001, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS002), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS003), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS004), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS005), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS006), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS007), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS008), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS009), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuAS010), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuExit, True)})
         Me.BarMain.Name = "BarMain"
         '
         'mnuA001
@@ -196,6 +199,18 @@ Partial Class MainMenu
         Me.mnuAS010.Caption = "AS010 Asset Department Reference"
         Me.mnuAS010.Id = 43
         Me.mnuAS010.Name = "mnuAS010"
+        '
+        'mnuAS007
+        '
+        Me.mnuAS007.Caption = "AS007 Import Asset From Purchase"
+        Me.mnuAS007.Id = 44
+        Me.mnuAS007.Name = "mnuAS007"
+        '
+        'mnuAS008
+        '
+        Me.mnuAS008.Caption = "AS008 Display in Report or Not Display in Report"
+        Me.mnuAS008.Id = 45
+        Me.mnuAS008.Name = "mnuAS008"
         '
         'mnuExit
         '
@@ -501,4 +516,6 @@ Partial Class MainMenu
     Friend WithEvents mnuAS009 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents mnuDP005 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents mnuAS010 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuAS007 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuAS008 As DevExpress.XtraBars.BarButtonItem
 End Class

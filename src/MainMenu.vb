@@ -147,6 +147,20 @@ Public Class MainMenu
         currentChildForm.Show()
     End Sub
 
+    Private Sub mnuAS007_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAS007.ItemClick
+        Dim currentChildForm As New AS007
+        mnuAS007.Enabled = False
+        currentChildForm.MdiParent = Me
+        currentChildForm.Show()
+    End Sub
+
+    Private Sub mnuAS008_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAS008.ItemClick
+        Dim currentChildForm As New AS008
+        mnuAS008.Enabled = False
+        currentChildForm.MdiParent = Me
+        currentChildForm.Show()
+    End Sub
+
     Private Sub mnuAS009_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAS009.ItemClick
         Dim currentChildForm As New AS009
         mnuAS009.Enabled = False

@@ -572,10 +572,10 @@ Namespace DevExpress.XtraEditors
                 _pending = Nothing
                 If value IsNot Nothing AndAlso Items.Contains(value) Then
                     SelectedItem = value
-                ElseIf DropDownStyle = ComboBoxStyle.DropDown Then
-                    Text = If(value Is Nothing, "", value.ToString)
                 Else
+                    ' Kept until the items arrive (the designer may set it before adding them).
                     _pending = value
+                    If DropDownStyle = ComboBoxStyle.DropDown Then Text = If(value Is Nothing, "", value.ToString)
                 End If
             End Set
         End Property

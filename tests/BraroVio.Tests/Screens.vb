@@ -36,6 +36,9 @@ Public Module Screens
         If TypeOf dgv.EditingControl Is TextBox Then
             dgv.EditingControl.Text = CStr(value)
             dgv.NotifyCurrentCellDirty(True)
+        ElseIf TypeOf dgv.EditingControl Is ComboBox Then
+            CType(dgv.EditingControl, ComboBox).SelectedValue = value
+            dgv.NotifyCurrentCellDirty(True)
         Else
             dgv.CurrentCell.Value = value
         End If
