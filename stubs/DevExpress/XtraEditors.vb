@@ -542,18 +542,19 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A drop-down list of Properties.Items; EditValue is the chosen item.</summary>
+    ''' <summary>A drop-down list of Properties.Items; EditValue is the chosen item, and stays when the items change.</summary>
     Public Class ComboBoxEdit
         Inherits ComboBox
         Private ReadOnly _properties As New RepositoryItemComboBox
-        Private _pending As Object
+        Private _editValue As Object
+        Private _syncing As Boolean
 
         Public Sub New()
             _properties.Owner = Me
             AddHandler _properties.Changed, Sub()
                                                 DropDownStyle = If(_properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
                                                 MaxDropDownItems = Math.Max(1, Math.Min(100, _properties.DropDownRows))
-                                                If _pending IsNot Nothing Then EditValue = _pending
+                                                ShowEditValue()
                                             End Sub
         End Sub
 
@@ -563,22 +564,33 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        Private Sub ShowEditValue()
+            _syncing = True
+            Try
+                If _editValue IsNot Nothing AndAlso Items.Contains(_editValue) Then
+                    SelectedItem = _editValue
+                ElseIf DropDownStyle = ComboBoxStyle.DropDown Then
+                    Text = If(_editValue Is Nothing, "", _editValue.ToString)
+                End If
+            Finally
+                _syncing = False
+            End Try
+        End Sub
+
         Public Property EditValue As Object
             Get
-                If SelectedIndex >= 0 Then Return SelectedItem
-                Return If(Text = "", Nothing, Text)
+                Return _editValue
             End Get
             Set(ByVal value As Object)
-                _pending = Nothing
-                If value IsNot Nothing AndAlso Items.Contains(value) Then
-                    SelectedItem = value
-                Else
-                    ' Kept until the items arrive (the designer may set it before adding them).
-                    _pending = value
-                    If DropDownStyle = ComboBoxStyle.DropDown Then Text = If(value Is Nothing, "", value.ToString)
-                End If
+                _editValue = value
+                ShowEditValue()
             End Set
         End Property
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            If Not _syncing AndAlso SelectedIndex >= 0 Then _editValue = SelectedItem
+            MyBase.OnSelectedIndexChanged(e)
+        End Sub
     End Class
 
     ''' <summary>A row of radio buttons, one per Properties.Items entry.</summary>

@@ -156,4 +156,50 @@ Public Class AssetRegisterTests
         Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อย"}, Ui.Messages.ToArray())
         Assert.Equal(1L, Exec("select count(*) from AS_ASSET_ITEM where ASSET_CODE = '01TA000001-0010' and DEPRE_FLAG is null"))
     End Sub
+
+    <Fact>
+    Public Sub AnAttachedPhotoIsShrunkAndKeptWithTheAsset()
+        Seed()
+        Dim photo As String = IO.Path.Combine(IO.Path.GetTempPath(), "asset-photo.png")
+        Using bmp As New Drawing.Bitmap(1200, 1200)
+            bmp.Save(photo, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Ui.ClearMessages()
+        Ui.Run(Sub()
+                   Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   Choose(f.LueAssetGroup, "TA000001")
+                   Choose(f.LueDepartCode, "D1")
+                   f.TbxAssetCode.Text = "01TA000001-0003"
+                   f.TbxPrice.Text = "900"
+                   TypeAndLeave(f.TbxLife, "3")
+                   Dim answer = Ui.ChooseFileWhenAsked(photo)
+                   Click(f.ImageBox1.BtnOpen)
+                   answer.Dispose()
+                   Click(f.BtnSave)
+                   f.Close()
+               End Sub)
+        Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อย"}, Ui.Messages.ToArray())
+        Dim stored As Byte() = Exec("select PHOTO_ASSET from AS_ASSET_ITEM where ASSET_CODE = '01TA000001-0003'")
+        Using img As Drawing.Image = Drawing.Image.FromStream(New IO.MemoryStream(stored))
+            Assert.Equal(New Drawing.Size(600, 600), img.Size)
+            Assert.Equal(Drawing.Imaging.ImageFormat.Jpeg, img.RawFormat)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GroupSearchFindsGroupsByDescription()
+        Seed()
+        Ui.ClearMessages()
+        Dim found As String()
+        Ui.Run(Sub()
+                   Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   ' The search panel drops down from its box.
+                   f.SearixteVanGroup1.BtnSearixteVanGroup.Controls.OfType(Of Button).First().PerformClick()
+                   f.SearixteVanGroup1.TbxAssetGroupDesc.Text = "rint"
+                   Click(f.SearixteVanGroup1.BtnSearch)
+                   found = f.SearixteVanGroup1.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_GROUP").ToString).Where(Function(g) g.StartsWith("TA")).ToArray()
+                   f.Close()
+               End Sub)
+        Assert.Equal(New String() {"TA000002"}, found)
+    End Sub
 End Class

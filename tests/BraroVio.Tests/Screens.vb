@@ -48,6 +48,11 @@ Public Module Screens
     ''' <summary>Clicks a button as the mouse does: the focus moves to it first, and a control that refuses to let it go cancels the click.</summary>
     Public Sub Click(ByVal button As Button)
         button.Select()
+        If button.FindForm() Is Nothing Then
+            ' A drop-down panel has no focus of its own to give up.
+            button.PerformClick()
+            Return
+        End If
         Dim active As Control = button.FindForm().ActiveControl
         While TypeOf active Is ContainerControl AndAlso CType(active, ContainerControl).ActiveControl IsNot Nothing
             active = CType(active, ContainerControl).ActiveControl
