@@ -32,6 +32,8 @@ create table if not exists as_asset_transfer (
     transfer_id serial primary key, asset_type varchar(1), asset_group varchar(50), asset_code varchar(15),
     from_dp varchar(50), to_dp varchar(50), status varchar(20), check_out_user varchar(50), check_out_date timestamp,
     check_in_user varchar(50), check_in_date timestamp);
+-- At most one pending transfer per asset.
+create unique index if not exists as_asset_transfer_pending on as_asset_transfer (asset_code) where status = 'TRANSFERING';
 create table if not exists as_asset_check (
     check_id serial primary key, asset_code varchar(15), input_date date, department_id varchar(50),
     status varchar(10), checker varchar(100), user_id varchar(50), update_date timestamp);

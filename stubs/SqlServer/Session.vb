@@ -34,9 +34,15 @@ Public Class Session
         Try
             Stream = Client.GetStream()
             Do
-                Dim type As Byte
-                Dim msg As Byte() = ReadMessage(Stream, type)
+                Dim type, status As Byte
+                Dim msg As Byte() = ReadMessage(Stream, type, status)
                 If msg Is Nothing Then Exit Do
+                ' A pooled connection reused by the client is reset first: an open transaction
+                ' is rolled back, as SQL Server does.
+                If (status And &H8) <> 0 AndAlso Tx IsNot Nothing Then
+                    Tx.Rollback()
+                    Tx = Nothing
+                End If
                 Select Case type
                     Case PreLogin : SendPreLogin()
                     Case Tds.Login7 : DoLogin(msg)

@@ -9,12 +9,15 @@ Public Module Tds
     Public ReadOnly Collation As Byte() = {&H1E, &H4, &HD0, &H0, &H0}
 
     ''' <summary>Reads one whole message (all its packets); Nothing when the client has gone.</summary>
-    Public Function ReadMessage(ByVal s As Stream, ByRef type As Byte) As Byte()
+    Public Function ReadMessage(ByVal s As Stream, ByRef type As Byte, ByRef status As Byte) As Byte()
         Dim body As New MemoryStream
+        Dim first As Boolean = True
         Do
             Dim header(7) As Byte
             If Not ReadExactly(s, header, 8) Then Return Nothing
             type = header(0)
+            If first Then status = header(1)
+            first = False
             Dim length As Integer = header(2) * 256 + header(3)
             Dim data(length - 9) As Byte
             If Not ReadExactly(s, data, length - 8) Then Return Nothing
