@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 ''' <summary>Points the program's settings at the local SQL Server stand-in, as choosing its server does.</summary>
 Public Module Db
     Public Sub UseLocalServer()
-        Dim ini As New IniFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CFG_MULTISERVER.INI"))
+        Dim ini As New IniFile(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Db).Assembly.Location), "CFG_MULTISERVER.INI"))
         CFDescription = ini.GetString("DATABASE_01", "DESCRIPTION", "")
         CFDataSource = ini.GetString("DATABASE_01", "DATASOURCE", "")
         CFDatabase = ini.GetString("DATABASE_01", "DATABASE_FACTORY", "")

@@ -83,7 +83,7 @@ Public Class LoginTests
         Dim readOnly60 As MainMenu = StartAs("READ60", "pw")
         Dim user70 As MainMenu = StartAs("USER70", "pw")
         Ui.Run(Sub()
-                   Assert.Equal("User ID : ADMIN50, Database : asset_account, Server : 127.0.0.1,14330, Version : 1.0.0.0", admin.BarInfo.Caption)
+                   Assert.Equal("User ID : ADMIN50, Database : asset_account, Server : 127.0.0.1,14330, Version : " & Application.ProductVersion, admin.BarInfo.Caption)
                    Assert.True(MenuItem(admin, "mnuAS001").Enabled)
                    Assert.True(MenuItem(admin, "BarDepre").Enabled)
                    Assert.False(MenuItem(readOnly60, "mnuAS001").Enabled)

@@ -8,6 +8,11 @@ Public Module Screens
             AddUser("SCREENS", "pw", "50", "*")
             Menu = LoginTests.StartAs("SCREENS", "pw", True)
         End If
+        ' Other tests log in as other users; the screens run as this login left the settings.
+        LoginUser = "SCREENS"
+        LoginAccountFlag = "*"
+        LoginUserGroup = "50"
+        UserDEP = "D1"
         Return Menu
     End Function
 

@@ -113,3 +113,24 @@ Public Module Ui
         End SyncLock
     End Sub
 End Module
+
+''' <summary>The tests that drive forms share the UI thread; when they are done every form is disposed there.</summary>
+<CollectionDefinition("UI")>
+Public Class UiCollection
+    Implements ICollectionFixture(Of UiCleanup)
+End Class
+
+Public Class UiCleanup
+    Implements IDisposable
+
+    ''' <summary>Disposes the forms left open or hidden, so that no control is finalized after the display is gone.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(Sub()
+                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                       f.Dispose()
+                   Next
+                   GC.Collect()
+                   GC.WaitForPendingFinalizers()
+               End Sub)
+    End Sub
+End Class
