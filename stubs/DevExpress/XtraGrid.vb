@@ -581,7 +581,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return InvalidRowHandle
         End Function
 
-        ''' <summary>The selected rows' handles in shown order; without multi-select, the focused row.</summary>
+        ''' <summary>The selected rows' handles in shown order (the focused row starts selected); without multi-select, the focused row.</summary>
         Public Function GetSelectedRows() As Integer()
             Dim rows As New List(Of Integer)
             If OptionsSelection.MultiSelect AndAlso GridControl IsNot Nothing Then
@@ -590,7 +590,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                     If h >= 0 Then rows.Add(h)
                 Next
             End If
-            If rows.Count = 0 AndAlso _focused >= 0 Then rows.Add(_focused)
+            If Not OptionsSelection.MultiSelect AndAlso _focused >= 0 Then rows.Add(_focused)
             rows.Sort()
             Return rows.ToArray()
         End Function
