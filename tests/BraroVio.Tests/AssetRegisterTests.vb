@@ -43,6 +43,7 @@ Public Class AssetRegisterTests
     Public Sub SavingNeedsADepartmentThenStoresTheAsset()
         Seed()
         Ui.ClearMessages()
+        Dim nextCode As String = Nothing
         Ui.Run(Sub()
                    Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
                    Choose(f.LueAssetGroup, "TA000002")
@@ -57,11 +58,15 @@ Public Class AssetRegisterTests
                    f.TbxPrice.Text = "12500.50"
                    TypeAndLeave(f.TbxFirstUseDate, "01/02/2024")
                    TypeAndLeave(f.TbxLife, "4")
+                   ' Option 3: the next running code is offered after the save.
+                   f.CbxOption3.Checked = True
                    Click(f.BtnSave)
+                   nextCode = f.TbxAssetCode.Text
                    f.Close()
                End Sub)
         Assert.Equal("กรุณาระบุ แผนก", Ui.Messages(0))
         Assert.Equal("บันทึกข้อมูลเรียบร้อย", Ui.Messages(1))
+        Assert.Equal("01TA000002-0003", nextCode)
         Assert.Equal("Printer|D2|12500.50|4.00|25.00|2028-01-31|*", Exec("select DESCRIPTION || '|' || DEPARTMENT_ID || '|' || PRICE || '|' || LIFE || '|' || RATE || '|' || EXPIRE_DATE || '|' || DEPRE_FLAG from AS_ASSET_ITEM where ASSET_CODE = '01TA000002-0002' and ASSET_TYPE = '1' and ASSET_GROUP = 'TA000002'"))
     End Sub
 
