@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The parameter entry and the viewer of a report screen. InitParameterTable reads the report's
 ''' parameters from the ReportParameterList resource, one line a parameter:
-''' REPORT_CODE|@PARAMETER|caption|TEXT or DATE|Y when required. InitReport builds an entry box for
+''' REPORT_CODE|@PARAMETER|caption|Y when required. InitReport builds an entry box for
 ''' each; VIEW REPORT hands their values, the formula values and the database log-on to the report
 ''' and shows it.
 ''' </summary>
@@ -33,12 +33,11 @@ Public Class ReportViewer
         Dim dt As New DataTable("PARAMETER")
         dt.Columns.Add("PARAM_NAME")
         dt.Columns.Add("CAPTION")
-        dt.Columns.Add("KIND")
         dt.Columns.Add("REQUIRED")
         For Each line As String In (My.Resources.ReportParameterList & "").Split(New String() {vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
             Dim part() As String = line.Split("|"c)
-            If part.Length >= 5 AndAlso part(0).Trim = ReportCode Then
-                dt.Rows.Add(part(1).Trim, part(2).Trim, part(3).Trim.ToUpper, part(4).Trim.ToUpper)
+            If part.Length >= 4 AndAlso part(0).Trim = ReportCode Then
+                dt.Rows.Add(part(1).Trim, part(2).Trim, part(3).Trim.ToUpper)
             End If
         Next
         Return dt
@@ -53,10 +52,6 @@ Public Class ReportViewer
         For Each dr As DataRow In ParamTable.Rows
             ParamPanel.Controls.Add(New Label With {.Text = dr("CAPTION").ToString, .AutoSize = True, .Margin = New Padding(3, 6, 3, 3)})
             Dim Tbx As New DevExpress.XtraEditors.TextEdit With {.Name = dr("PARAM_NAME").ToString, .Width = 110}
-            If dr("KIND").ToString = "DATE" Then
-                Tbx.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
-                Tbx.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/(0?[1-9]|1[012])/[0-9]{4}"
-            End If
             Inputs.Add(Tbx)
             ParamPanel.Controls.Add(Tbx)
         Next
@@ -74,9 +69,7 @@ Public Class ReportViewer
         Next
         Try
             For i As Integer = 0 To Inputs.Count - 1
-                Dim Value As String = Inputs(i).Text.Trim
-                If ParamTable.Rows(i)("KIND").ToString = "DATE" Then Value = ThDate2DBDate(Value)
-                Report.SetParameterValue(ParamTable.Rows(i)("PARAM_NAME").ToString, Value)
+                Report.SetParameterValue(ParamTable.Rows(i)("PARAM_NAME").ToString, Inputs(i).Text.Trim)
             Next
             For Each Item As DictionaryEntry In Formulas
                 Report.DataDefinition.FormulaFields(Item.Key.ToString).Text = Item.Value.ToString
