@@ -81,3 +81,30 @@ create or replace function as_rsr01_report(asset_type text)
     where g.asset_type = as_rsr01_report.asset_type or coalesce(as_rsr01_report.asset_type, '') = ''
     order by g.asset_type, g.asset_group
 $$ language sql;
+
+-- ASR03: assets of every branch (the branch is the first character of the code), filtered by
+-- each parameter; a blank parameter means no filter, @DESTROY_FLAG '*' written-off assets only.
+create or replace function get_asset_all_branch(asset_type text, asset_group text, department_code text,
+    ac_code_from text, ac_code_to text, asset_code text, bdate text, edate text, destroy_flag text, emp_code text)
+    returns table (asset_type text, desc_thai text, desc_eng text, ac_code_group text, asset_code text,
+                   buy_date text, purchase_code text, description text, life numeric, expire_date text,
+                   model text, ac_code text, qty integer, price numeric, ref text, remark text,
+                   emp_code text, branch_code text) as $$
+    select i.asset_type, t.desc_thai, t.desc_eng, i.asset_group, i.asset_code, to_char(i.buy_date, 'DD/MM/YYYY'),
+           i.purchase_code, i.description, i.life, to_char(i.expire_date, 'DD/MM/YYYY'), i.model, i.ac_code,
+           i.qty, i.price, i.ref, i.remark, i.emp_code, left(i.asset_code, 1)
+    from as_asset_item i
+    left join as_asset_type t on t.asset_type = i.asset_type
+    left join cs_employee e on e.pcode = i.emp_code
+    where (i.asset_type = $1 or coalesce($1, '') = '')
+      and (i.asset_group = $2 or coalesce($2, '') = '')
+      and (i.department_id = $3 or coalesce($3, '') = '')
+      and (i.ac_code >= $4 or coalesce($4, '') = '')
+      and (i.ac_code <= $5 or coalesce($5, '') = '')
+      and (i.asset_code = $6 or coalesce($6, '') = '')
+      and (i.buy_date >= nullif($7, '')::date or coalesce($7, '') = '')
+      and (i.buy_date <= nullif($8, '')::date or coalesce($8, '') = '')
+      and (i.destroy_flag = '*' or coalesce($9, '') = '')
+      and (i.emp_code = $10 or e.pname like '%' || $10 || '%' or coalesce($10, '') = '')
+    order by i.description, i.asset_code
+$$ language sql;

@@ -600,6 +600,7 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly _buttons As New List(Of RadioButton)
         Private _selectedIndex As Integer = -1
         Private _pending As Object
+        Private _quiet As Boolean
         Public Event SelectedIndexChanged As EventHandler
 
         Public Sub New()
@@ -627,7 +628,13 @@ Namespace DevExpress.XtraEditors
                 _buttons.Add(b)
                 Controls.Add(b)
             Next
-            If _pending IsNot Nothing Then EditValue = _pending
+            ' The value the designer gave is applied without raising the event, as after EndInit.
+            _quiet = True
+            Try
+                If _pending IsNot Nothing Then EditValue = _pending
+            Finally
+                _quiet = False
+            End Try
         End Sub
 
         Public Property SelectedIndex As Integer
@@ -640,7 +647,7 @@ Namespace DevExpress.XtraEditors
                 For i As Integer = 0 To _buttons.Count - 1
                     _buttons(i).Checked = (i = value)
                 Next
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+                If Not _quiet Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
