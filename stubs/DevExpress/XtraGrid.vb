@@ -276,8 +276,8 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Class ColumnView
         Inherits BaseView
-        Public Const InvalidRowHandle As Integer = -999999
-        Public Const NewItemRowHandle As Integer = -999998
+        Private Const InvalidRowHandle As Integer = -999999
+        Private Const NewItemRowHandle As Integer = -999998
         Private _table As DataTable
         Private _view As DataView
         Private _focused As Integer = InvalidRowHandle

@@ -113,9 +113,7 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class GroupField
         Public Sub New(ByVal fieldName As String, ByVal sortOrder As XRColumnSortOrder)
-            Me.FieldName = fieldName
         End Sub
-        Friend ReadOnly FieldName As String
     End Class
 
     Public Class Band
@@ -164,7 +162,6 @@ Namespace DevExpress.XtraReports.UI
         Implements ISupportInitialize
         Public ReadOnly Property Bands As New List(Of Band)
         Public Property DataSource As Object
-        Public Property DataMember As String = ""
         Public Property Dpi As Single = 100
         Public Property Landscape As Boolean
         Public Property PageHeight As Integer
@@ -182,7 +179,6 @@ Namespace DevExpress.XtraReports.UI
             If TypeOf DataSource Is DataTable Then Return CType(DataSource, DataTable)
             Dim ds As DataSet = TryCast(DataSource, DataSet)
             If ds Is Nothing OrElse ds.Tables.Count = 0 Then Return Nothing
-            If DataMember <> "" AndAlso ds.Tables.Contains(DataMember) Then Return ds.Tables(DataMember)
             For Each band As Band In Bands
                 For Each c As XRControl In band.AllControls()
                     For Each b As XRBinding In c.DataBindings

@@ -103,4 +103,25 @@ Public Class AssetCountTests
         Report(Of ASC02)("mnuASC02", "D1", "", "1")
         Assert.Equal(New String() {"กรุณากรอก วันที่ check ทรัพย์สิน ก่อน"}, Ui.Messages.ToArray())
     End Sub
+
+    <Fact>
+    Public Sub ViewingAgainReplacesTheParameters()
+        Seed()
+        Exec("insert into AS_ASSET_ITEM (ASSET_CODE, ASSET_TYPE, ASSET_GROUP, DEPARTMENT_ID, DESCRIPTION, DEPRE_FLAG) values ('01TG000001-0006', '1', 'TG000001', 'D2', 'Fan', '*')")
+        Dim first, second As String()
+        Ui.Run(Sub()
+                   Dim f As ASC02 = OpenFromMenu(Of ASC02)("mnuASC02")
+                   Dim rows As DataGridView = f.Controls.Find("Rows", True).OfType(Of DataGridView).First()
+                   f.TbxStockDate.Text = "15/03/2024"
+                   f.TbxDepCode.Text = "D1"
+                   Click(f.BtnViewReport)
+                   first = CType(rows.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_CODE").ToString).Where(Function(c) c.StartsWith("01TG")).ToArray()
+                   f.TbxDepCode.Text = "D2"
+                   Click(f.BtnViewReport)
+                   second = CType(rows.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_CODE").ToString).Where(Function(c) c.StartsWith("01TG")).ToArray()
+                   f.Close()
+               End Sub)
+        Assert.Equal(5, first.Length)
+        Assert.Equal(New String() {"01TG000001-0006"}, second)
+    End Sub
 End Class
