@@ -24,7 +24,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property EndEdit As New NavigatorButton
         Public ReadOnly Property CancelEdit As New NavigatorButton
         Public ReadOnly Property Append As New NavigatorButton
-        Public ReadOnly Property Remove As New NavigatorButton
     End Class
 
     ''' <summary>The navigator below the grid: Append adds a row, Remove deletes the focused one.</summary>

@@ -10,18 +10,6 @@ Public Class AssetChangeTests
              "('01TD000001-0003', '1', 'TD000001', 'D1', 'Paper', null, null)")
     End Sub
 
-    Private Function Codes(ByVal table As DataTable) As String()
-        Return table.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_CODE").ToString).Where(Function(c) c.StartsWith("01TD")).OrderBy(Function(c) c).ToArray()
-    End Function
-
-    Private Sub SelectCodes(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView, ParamArray codes() As String)
-        Dim dgv As DataGridView = GridOf(grid)
-        dgv.ClearSelection()
-        For Each r As DataGridViewRow In dgv.Rows
-            r.Selected = codes.Contains(view.GetRowCellValue(r.Index, "ASSET_CODE").ToString)
-        Next
-    End Sub
-
     <Fact>
     Public Sub AFixedAssetIsWrittenOffWithItsEndDate()
         Seed()
@@ -70,8 +58,8 @@ Public Class AssetChangeTests
                    Click(f.BtnToConsume)
                    SelectCodes(f.GridControl2, f.BandedGridView2, "01TD000001-0003")
                    Click(f.BtnToFixed)
-                   fixedAfter = Codes(f.DataTable1)
-                   consumableAfter = Codes(f.DataTable2)
+                   fixedAfter = Codes("01TD", f.DataTable1)
+                   consumableAfter = Codes("01TD", f.DataTable2)
                    f.Close()
                End Sub)
         Assert.Equal(New String() {"กรุณาเลือก ทรัพย์สินที่ต้องการโอนในตารางด้านบนก่อน", "เปลี่ยนประเภทเรียบร้อยแล้ว", "เปลี่ยนประเภทเรียบร้อยแล้ว"}, Ui.Messages.ToArray())
@@ -104,7 +92,7 @@ Public Class AssetChangeTests
         Dim listed As String()
         Ui.Run(Sub()
                    Dim f As SP001 = OpenFromMenu(Of SP001)("mnuSP001")
-                   listed = Codes(f.DataTable1)
+                   listed = Codes("01TD", f.DataTable1)
                    f.BandedGridView1.FocusedRowHandle = f.BandedGridView1.LocateByValue(0, f.BandedGridView1.Columns("ASSET_CODE"), "01TD000001-0002")
                    TypeInCell(f.GridControl1, "DEPARTMENT_ID", "D2")
                    Click(f.BtnSave)

@@ -19,7 +19,7 @@ Public Class AssetCountTests
         Ui.Run(Sub()
                    Dim f As ASC01 = OpenFromMenu(Of ASC01)("mnuASC01")
                    f.TbxInputDate.Text = dateText
-                   Dim answer = Ui.ChooseFileWhenAsked(file)
+                   Dim answer = Ui.AnswerFileDialog(file, "Open")
                    f.TbeBrowse.Controls.OfType(Of Button).First().PerformClick()
                    answer.Dispose()
                    Click(f.BtnLoadXML)

@@ -177,7 +177,7 @@ Public Class AssetRegisterTests
                    f.TbxAssetCode.Text = "01TA000001-0003"
                    f.TbxPrice.Text = "900"
                    TypeAndLeave(f.TbxLife, "3")
-                   Dim answer = Ui.ChooseFileWhenAsked(photo)
+                   Dim answer = Ui.AnswerFileDialog(photo, "Open")
                    Click(f.ImageBox1.BtnOpen)
                    answer.Dispose()
                    Click(f.BtnSave)

@@ -67,7 +67,7 @@ Public Class ReferenceScreenMoreTests
                    ClickNavigator(f.GridControl1, "Append")
                    TypeInCell(f.GridControl1, "ASSET_GROUP", "TG000003")
                    TypeInCell(f.GridControl1, "ASSET_GROUP_DESC", "new group")
-                   Dim answer = Ui.ChooseFileWhenAsked(photo)
+                   Dim answer = Ui.AnswerFileDialog(photo, "Open")
                    Click(f.ImageBox1.BtnOpen)
                    answer.Dispose()
                    Click(f.BtnSave)

@@ -77,4 +77,18 @@ Public Module Screens
         lookUp.Select()
         lookUp.EditValue = value
     End Sub
+
+    ''' <summary>The asset codes of a table that start with the prefix, in order.</summary>
+    Public Function Codes(ByVal prefix As String, ByVal table As DataTable) As String()
+        Return table.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_CODE").ToString).Where(Function(c) c.StartsWith(prefix)).OrderBy(Function(c) c).ToArray()
+    End Function
+
+    ''' <summary>Selects the rows whose asset code is given, as ctrl-clicks do.</summary>
+    Public Sub SelectCodes(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView, ParamArray codes() As String)
+        Dim dgv As DataGridView = GridOf(grid)
+        dgv.ClearSelection()
+        For Each r As DataGridViewRow In dgv.Rows
+            r.Selected = codes.Contains(view.GetRowCellValue(r.Index, "ASSET_CODE").ToString)
+        Next
+    End Sub
 End Module

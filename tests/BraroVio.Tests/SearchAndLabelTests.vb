@@ -49,7 +49,7 @@ Public Class SearchAndLabelTests
                    f.ChkDestroyed.Checked = True
                    Click(f.BtnSearch)
                    destroyed = f.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("BRANCH_CODE").ToString & ":" & r("ASSET_CODE").ToString).ToArray()
-                   Dim answer = Ui.SaveFileWhenAsked(xls)
+                   Dim answer = Ui.AnswerFileDialog(xls, "Save")
                    Click(f.BtnExport)
                    answer.Dispose()
                    Dim read As New System.Windows.Forms.Timer With {.Interval = 200}
@@ -93,7 +93,7 @@ Public Class SearchAndLabelTests
                    Click(f.BtnPrint)
                    Pump()
                    printed = PreviewText()
-                   Dim answer = Ui.SaveFileWhenAsked(xls)
+                   Dim answer = Ui.AnswerFileDialog(xls, "Save")
                    Click(f.BtnExport)
                    answer.Dispose()
                    f.Close()

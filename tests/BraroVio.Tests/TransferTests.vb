@@ -9,19 +9,6 @@ Public Class TransferTests
              "('01TC000001-0001', '1', 'TC000001', 'D1', 'Desk 1', '*'), ('01TC000001-0002', '1', 'TC000001', 'D1', 'Desk 2', '*'), ('01TC000001-0003', '1', 'TC000001', 'D1', 'Desk 3', '*')")
     End Sub
 
-    Private Function Codes(ByVal table As DataTable) As String()
-        Return table.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_CODE").ToString).Where(Function(c) c.StartsWith("01TC")).OrderBy(Function(c) c).ToArray()
-    End Function
-
-    ''' <summary>Selects the rows whose asset code is given, as ctrl-clicks do.</summary>
-    Private Sub SelectCodes(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView, ParamArray codes() As String)
-        Dim dgv As DataGridView = GridOf(grid)
-        dgv.ClearSelection()
-        For Each r As DataGridViewRow In dgv.Rows
-            r.Selected = codes.Contains(view.GetRowCellValue(r.Index, "ASSET_CODE").ToString)
-        Next
-    End Sub
-
     <Fact>
     Public Sub AssetsTransferOutAndACancelledOneStays()
         Seed()
@@ -38,11 +25,11 @@ Public Class TransferTests
                    dgv.Sort(dgv.Columns("colASSET_CODE"), System.ComponentModel.ListSortDirection.Descending)
                    SelectCodes(f.GridControl1, f.BandedGridView1, "01TC000001-0001", "01TC000001-0003")
                    Click(f.BtnCheckOut)
-                   left = Codes(f.DataTable1)
-                   pending = Codes(f.DataTable2)
+                   left = Codes("01TC", f.DataTable1)
+                   pending = Codes("01TC", f.DataTable2)
                    SelectCodes(f.GridControl2, f.GridView2, "01TC000001-0003")
                    Click(f.BtnCancel)
-                   leftAfterCancel = Codes(f.DataTable1)
+                   leftAfterCancel = Codes("01TC", f.DataTable1)
                    f.Close()
                End Sub)
         Assert.Equal(New String() {"แผนกที่ต้องการโอนไป ห้ามเป็นแผนกเดิม", "โอนออกเรียบร้อยแล้ว"}, Ui.Messages.Take(2).ToArray())
@@ -82,10 +69,10 @@ Public Class TransferTests
                    Dim f As AS003 = OpenFromMenu(Of AS003)("mnuAS003")
                    Click(f.BtnCheckOut)
                    Choose(f.LueDepartCode, "D2")
-                   incoming = Codes(f.DataTable2)
+                   incoming = Codes("01TC", f.DataTable2)
                    SelectCodes(f.GridControl2, f.GridView2, "01TC000001-0002")
                    Click(f.BtnCheckOut)
-                   assetsAfter = Codes(f.DataTable1)
+                   assetsAfter = Codes("01TC", f.DataTable1)
                    f.Close()
                End Sub)
         Assert.Equal(New String() {"กรุณาเลือก แผนก ก่อน", "รับเข้าเรียบร้อยแล้ว"}, Ui.Messages.ToArray())

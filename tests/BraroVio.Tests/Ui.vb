@@ -84,15 +84,15 @@ Public Module Ui
         Return timer
     End Function
 
-    ''' <summary>Chooses a file in the next file dialog: types its path and presses Open.</summary>
-    Public Function ChooseFileWhenAsked(ByVal path As String) As System.Windows.Forms.Timer
+    ''' <summary>Answers the next file dialog: types the path and presses its button (Open or Save).</summary>
+    Public Function AnswerFileDialog(ByVal path As String, ByVal button As String) As System.Windows.Forms.Timer
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler timer.Tick, Sub()
                                    Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible)
                                    If dialog Is Nothing Then Return
                                    timer.Stop()
                                    dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                                   dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
+                                   dialog.Controls.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
                                End Sub
         timer.Start()
         Return timer
@@ -105,20 +105,6 @@ Public Module Ui
         Dim raise = GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         raise.Invoke(dgv, New Object() {New DataGridViewCellEventArgs(0, row)})
     End Sub
-
-    ''' <summary>Types a path into the next save dialog and presses Save.</summary>
-    Public Function SaveFileWhenAsked(ByVal path As String) As System.Windows.Forms.Timer
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 150}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible)
-                                   If dialog Is Nothing Then Return
-                                   timer.Stop()
-                                   dialog.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                                   dialog.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
-                               End Sub
-        timer.Start()
-        Return timer
-    End Function
 
     Public Sub ClearMessages()
         Answer = DialogResult.None
