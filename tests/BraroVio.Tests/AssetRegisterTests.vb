@@ -207,4 +207,52 @@ Public Class AssetRegisterTests
                End Sub)
         Assert.Equal(New String() {"TA000002"}, found)
     End Sub
+
+    <Fact>
+    Public Sub LeavingTheEmployeeCodeShowsTheName()
+        Seed()
+        Dim name As String = Nothing
+        Ui.Run(Sub()
+                   Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   Choose(f.LueEmpCode, "E01")
+                   f.SelectNextControl(f.LueEmpCode, True, True, True, True)
+                   name = f.TbxEmpName.Text
+                   f.Close()
+               End Sub)
+        Assert.Equal("Somchai", name)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheScreen()
+        Seed()
+        Dim code, desc, group As String
+        Ui.Run(Sub()
+                   Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   TypeAndLeave(f.TbxAssetCode, "01TA000001-0001")
+                   Choose(f.LueAssetGroup, "TA000001")
+                   Click(f.BtnClear)
+                   code = f.TbxAssetCode.Text
+                   desc = f.TbxDesc.Text
+                   group = f.LueAssetGroup.Text
+                   f.Close()
+               End Sub)
+        Assert.Equal("", code & desc & group)
+    End Sub
+
+    <Fact>
+    Public Sub ReloadingTheReferenceListsOffersNewDepartments()
+        Seed()
+        Exec("delete AS_ASSET_DEPARTMENT where DEPARTMENT_ID = 'D9'")
+        Dim before, after As Boolean
+        Ui.Run(Sub()
+                   Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   before = f.LueDepartCode.Properties.GetDataSourceRowByKeyValue("D9") IsNot Nothing
+                   Exec("insert into AS_ASSET_DEPARTMENT (DEPARTMENT_ID, DEPARTMENT_NAME) values ('D9', 'New')")
+                   Click(f.BtnLoadRef)
+                   after = f.LueDepartCode.Properties.GetDataSourceRowByKeyValue("D9") IsNot Nothing
+                   f.Close()
+               End Sub)
+        Assert.False(before)
+        Assert.True(after)
+    End Sub
 End Class
