@@ -153,7 +153,7 @@ Namespace CrystalDecisions.Windows.Forms
             End Set
         End Property
 
-        Public Sub RefreshReport()
+        Private Sub RefreshReport()
             If _report Is Nothing Then Return
             Dim data As DataTable = _report.GetData()
             _header.Text = _report.Title & vbCrLf & String.Join("  ", _report.ParameterValues.Select(Function(p) p.Key & " = " & Convert.ToString(p.Value)))
