@@ -1,10 +1,11 @@
 -- Stored procedures that feed the report screens (ASR01, ASR02, ASR05, DSR01-DSR04, RSR01). A
 -- blank optional parameter means no filter.
 
+drop function if exists as_asr01_report(text, text);
 create or replace function as_asr01_report(asset_type text, department_id text)
     returns table (asset_code text, ac_code text, description text, model text, department_id text,
-                   buy_date date, price numeric, life numeric) as $$
-    select i.asset_code, i.ac_code, i.description, i.model, i.department_id, i.buy_date, i.price, i.life
+                   buy_date text, price numeric, life numeric) as $$
+    select i.asset_code, i.ac_code, i.description, i.model, i.department_id, to_char(i.buy_date, 'DD/MM/YYYY'), i.price, i.life
     from as_asset_item i
     where i.asset_type = as_asr01_report.asset_type
       and (i.department_id = as_asr01_report.department_id or coalesce(as_asr01_report.department_id, '') = '')

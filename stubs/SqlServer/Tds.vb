@@ -105,6 +105,8 @@ Public Module Tds
 
     ''' <summary>The TDS type of a result column of the given .NET type.</summary>
     Public Sub WriteTypeInfo(ByVal w As BinaryWriter, ByVal t As Type, ByVal scale As Integer)
+        ' A PostgreSQL date (DateOnly) goes as a datetime, which SqlClient hands on as a DateTime.
+        If t Is GetType(DateOnly) Then t = GetType(DateTime)
         Select Case Type.GetTypeCode(t)
             Case TypeCode.Int16, TypeCode.Int32, TypeCode.Byte
                 w.Write(CByte(&H26)) : w.Write(CByte(4))
@@ -128,6 +130,8 @@ Public Module Tds
     End Sub
 
     Public Sub WriteValue(ByVal w As BinaryWriter, ByVal t As Type, ByVal scale As Integer, ByVal value As Object)
+        If t Is GetType(DateOnly) Then t = GetType(DateTime)
+        If TypeOf value Is DateOnly Then value = CType(value, DateOnly).ToDateTime(TimeOnly.MinValue)
         Dim isNull As Boolean = value Is Nothing OrElse IsDBNull(value)
         Select Case Type.GetTypeCode(t)
             Case TypeCode.Int16, TypeCode.Int32, TypeCode.Byte

@@ -39,7 +39,10 @@ Public Class ReportTests
     <Fact>
     Public Sub AssetListOfATypeAndDepartment()
         Seed()
-        Assert.Equal(New String() {"01TH000001-0001"}, Column(View(Of ASR01)("mnuASR01", "7", "D1"), "ASSET_CODE"))
+        Exec("update AS_ASSET_ITEM set BUY_DATE = '2020-01-15' where ASSET_CODE = '01TH000001-0001'")
+        Dim t As DataTable = View(Of ASR01)("mnuASR01", "7", "D1")
+        Assert.Equal(New String() {"01TH000001-0001"}, Column(t, "ASSET_CODE"))
+        Assert.Equal(New String() {"15/01/2020"}, Column(t, "BUY_DATE"))
     End Sub
 
     <Fact>

@@ -103,4 +103,19 @@ Public Class SqlServerStandInTests
             End Using
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DateColumnReadsBackAsDateTime()
+        Using conn As SqlConnection = Open()
+            Dim cmd As SqlCommand = conn.CreateCommand
+            cmd.CommandText = "delete AS_ASSET_ITEM where ASSET_CODE = 'DATE-0001'; insert into AS_ASSET_ITEM (ASSET_CODE, ASSET_TYPE, BUY_DATE) values ('DATE-0001', '1', '2020-01-15')"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "select BUY_DATE, END_DATE from AS_ASSET_ITEM where ASSET_CODE = 'DATE-0001'"
+            Using r As SqlDataReader = cmd.ExecuteReader
+                Assert.True(r.Read)
+                Assert.Equal(New DateTime(2020, 1, 15), r("BUY_DATE"))
+                Assert.True(r.IsDBNull(1))
+            End Using
+        End Using
+    End Sub
 End Class
