@@ -6,9 +6,11 @@ create table if not exists cs_user (
     department_id varchar(50));
 create table if not exists as_asset_type (asset_type varchar(1) primary key, desc_thai varchar(100), desc_eng varchar(100));
 insert into as_asset_type values
-    ('1','ที่ดิน','Land'), ('2','อาคาร','Building'), ('3','เครื่องจักร','Machinery'),
-    ('4','ยานพาหนะ','Vehicle'), ('5','เครื่องใช้สำนักงาน','Office equipment'), ('6','คอมพิวเตอร์','Computer'),
-    ('7','เครื่องมือ','Tools'), ('8','เฟอร์นิเจอร์','Furniture'), ('9','อื่นๆ','Others')
+    ('1','ที่ดินและส่วนปรับปรุงที่ดิน','Land and land improvements'),
+    ('2','อาคารโรงงานและสิ่งปลูกสร้าง','Factory buildings and structures'), ('3','เครื่องจักร','Machinery'),
+    ('4','อุปกรณ์และเครื่องมือใช้ในโรงงาน','Factory equipment and tools'), ('5','อุปกรณ์สำนักงาน','Office equipment'),
+    ('6','เครื่องตกแต่ง เฟอร์นิเจอร์','Fixtures and furniture'), ('7','ยานพาหนะ','Vehicles'),
+    ('8','โปรแกรมคอมพิวเตอร์','Computer software'), ('9','ทรัพย์สินรอดำเนินการ','Assets in progress')
     on conflict do nothing;
 create table if not exists as_asset_group (
     asset_type varchar(1), asset_group varchar(50), asset_group_desc varchar(255), model varchar(255),

@@ -237,8 +237,8 @@ Partial Public Class A001
             Sqlcmd.Parameters.AddWithValue("@DESCRIPTION", GlobalFunction.ParamText(TbxDesc.Text))
             Sqlcmd.Parameters.AddWithValue("@MODEL", GlobalFunction.ParamText(TbxModel.Text))
             Sqlcmd.Parameters.AddWithValue("@QTY", GlobalFunction.ParamText(TbxQty.Text))
-            ' CStr(Nothing) yields "", so an empty Rate reaches ParamText as "". Price and Life
-            ' are stopped earlier by ValidateSave.
+            ' CStr(Nothing) yields Nothing, which ParamText turns into DBNull as it does "", so an
+            ' empty Rate is saved as NULL. Price and Life are stopped earlier by ValidateSave.
             Sqlcmd.Parameters.AddWithValue("@PRICE", GlobalFunction.ParamText(CStr(TbxPrice.EditValue)))
             Sqlcmd.Parameters.AddWithValue("@REF", GlobalFunction.ParamText(TbxREF.Text))
             Sqlcmd.Parameters.AddWithValue("@BUY_DATE", GlobalFunction.ParamText(DateFunction.ThDate2DBDate(TbxBuyDate.Text)))

@@ -13,11 +13,11 @@ Module GlobalFunction
 
 
     ''' <summary>
-    ''' A blank or whitespace-only value becomes DBNull for SQL parameters. Any other value is
-    ''' trimmed.
+    ''' A missing (Nothing), blank or whitespace-only value becomes DBNull for SQL parameters. Any
+    ''' other value is trimmed.
     ''' </summary>
     Public Function ParamText(ByVal t As String)
-        If t.Trim = "" Then
+        If t Is Nothing OrElse t.Trim = "" Then
             Return DBNull.Value
         Else
             Return t.Trim

@@ -44,6 +44,8 @@ Public Class MainMenu
             mnuAS004.Enabled = False
             mnuAS005.Enabled = False
             mnuAS006.Enabled = False
+            mnuAS007.Enabled = False
+            mnuAS008.Enabled = False
             mnuAS009.Enabled = False
             mnuAS010.Enabled = False
             mnuASC01.Enabled = False

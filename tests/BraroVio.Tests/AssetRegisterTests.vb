@@ -108,11 +108,14 @@ Public Class AssetRegisterTests
     End Sub
 
     <Fact>
-    Public Sub ClickingAGridRowShowsThatAsset()
+    Public Sub ClickingAGridRowShowsThatAssetWhichSavesWithAnEmptyRate()
         Seed()
+        Exec("update AS_ASSET_ITEM set RATE = null where ASSET_CODE = '01TA000002-0001'")
+        Ui.ClearMessages()
         Dim code, desc As String
         Ui.Run(Sub()
                    Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   Choose(f.LueDepartCode, "D2")
                    Dim dgv As DataGridView = GridOf(f.GridControl1)
                    dgv.Select()
                    Dim row As Integer = dgv.Rows.Cast(Of DataGridViewRow).First(Function(r) f.BandedGridView1.GetRowCellValue(r.Index, "ASSET_CODE").ToString = "01TA000002-0001").Index
@@ -120,10 +123,13 @@ Public Class AssetRegisterTests
                    Ui.ClickCell(dgv, row)
                    code = f.TbxAssetCode.Text
                    desc = f.TbxDesc.Text
+                   Click(f.BtnSave)
                    f.Close()
                End Sub)
         Assert.Equal("01TA000002-0001", code)
         Assert.Equal("Printer A", desc)
+        Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อย"}, Ui.Messages.ToArray())
+        Assert.True(IsDBNull(Exec("select RATE from AS_ASSET_ITEM where ASSET_CODE = '01TA000002-0001'")))
     End Sub
 
     <Fact>

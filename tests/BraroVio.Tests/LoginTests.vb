@@ -89,6 +89,8 @@ Public Class LoginTests
                    Assert.False(MenuItem(readOnly60, "mnuAS001").Enabled)
                    Assert.False(MenuItem(readOnly60, "BarDepre").Enabled)
                    Assert.False(MenuItem(readOnly60, "BarUtility").Enabled)
+                   Assert.False(MenuItem(readOnly60, "mnuAS007").Enabled)
+                   Assert.False(MenuItem(readOnly60, "mnuAS008").Enabled)
                    Assert.True(MenuItem(readOnly60, "mnuA001").Enabled)
                    Assert.False(MenuItem(user70, "mnuAS001").Enabled)
                    Assert.True(MenuItem(user70, "mnuAS002").Enabled)
@@ -102,7 +104,7 @@ End Class
 <Collection("UI")>
 Public Class MainWindowTests
     <Fact>
-    Public Sub HelpWithoutTheManualShowsTheError()
+    Public Sub HelpUnderMonoShowsTheErrorInPlaceOfTheManual()
         Ui.ClearMessages()
         Ui.Run(Sub() LoginTests.FindItem(LoggedInMenu.MainMenuStrip.Items, "mnuHelp").PerformClick())
         Assert.Equal(1, Ui.Messages.Count)
