@@ -21,6 +21,11 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property EditMask As String = ""
         Public Property ShowPlaceHolders As Boolean = True
         Public Property UseMaskAsDisplayFormat As Boolean
+
+        ''' <summary>False for a non-empty text that a RegEx mask does not match whole.</summary>
+        Friend Function Accepts(ByVal text As String) As Boolean
+            Return MaskType <> MaskType.RegEx OrElse EditMask = "" OrElse text = "" OrElse System.Text.RegularExpressions.Regex.IsMatch(text, "\A(?:" & EditMask & ")\z")
+        End Function
     End Class
 End Namespace
 
@@ -370,6 +375,12 @@ Namespace DevExpress.XtraEditors
             MyBase.OnTextChanged(e)
         End Sub
 
+        ''' <summary>The box keeps the focus while its text does not match a RegEx mask.</summary>
+        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+            If Not _properties.Mask.Accepts(Text) Then e.Cancel = True
+            MyBase.OnValidating(e)
+        End Sub
+
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             MyBase.OnKeyDown(e)
             If EnterMoveNextControl AndAlso e.KeyCode = Keys.Enter AndAlso Parent IsNot Nothing Then
@@ -467,6 +478,24 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>Has a drop-down draw its items itself: under Mono a DropDownList ComboBox draws no Thai text.</summary>
+    Friend Module DrawItems
+        Friend Sub Own(ByVal combo As ComboBox)
+            combo.DrawMode = DrawMode.OwnerDrawFixed
+            RemoveHandler combo.DrawItem, AddressOf DrawItem
+            AddHandler combo.DrawItem, AddressOf DrawItem
+        End Sub
+
+        Private Sub DrawItem(ByVal sender As Object, ByVal e As DrawItemEventArgs)
+            Dim combo As ComboBox = CType(sender, ComboBox)
+            e.DrawBackground()
+            If e.Index >= 0 AndAlso e.Index < combo.Items.Count Then
+                TextRenderer.DrawText(e.Graphics, combo.GetItemText(combo.Items(e.Index)), e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
+            End If
+            e.DrawFocusRectangle()
+        End Sub
+    End Module
+
     ''' <summary>A drop-down list of Properties.DataSource; EditValue is the ValueMember of the chosen row.</summary>
     Public Class LookUpEdit
         Inherits ComboBox
@@ -478,6 +507,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
+            DrawItems.Own(Me)
             AddHandler _properties.Changed, AddressOf Rebind
         End Sub
 
@@ -551,6 +581,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             _properties.Owner = Me
+            DrawItems.Own(Me)
             AddHandler _properties.Changed, Sub()
                                                 DropDownStyle = If(_properties.TextEditStyle = TextEditStyles.Standard, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList)
                                                 MaxDropDownItems = Math.Max(1, Math.Min(100, _properties.DropDownRows))

@@ -321,6 +321,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 RemoveHandler dgv.CellClick, AddressOf OnCellClick
                 RemoveHandler dgv.CellDoubleClick, AddressOf OnCellDoubleClick
                 RemoveHandler dgv.DataError, AddressOf OnDataError
+                RemoveHandler dgv.CellValidating, AddressOf OnCellValidating
+                RemoveHandler dgv.EditingControlShowing, AddressOf OnEditingControlShowing
                 If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf OnListChanged
                 _table = table
                 _view = If(table Is Nothing, Nothing, New DataView(table))
@@ -339,6 +341,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 AddHandler dgv.CellClick, AddressOf OnCellClick
                 AddHandler dgv.CellDoubleClick, AddressOf OnCellDoubleClick
                 AddHandler dgv.DataError, AddressOf OnDataError
+                AddHandler dgv.CellValidating, AddressOf OnCellValidating
+                AddHandler dgv.EditingControlShowing, AddressOf OnEditingControlShowing
                 If _view IsNot Nothing Then AddHandler _view.ListChanged, AddressOf OnListChanged
             Finally
                 _binding = False
@@ -373,6 +377,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             If c.DisplayFormat.FormatString <> "" Then col.DefaultCellStyle.Format = c.DisplayFormat.FormatString
             Return col
         End Function
+
+        ''' <summary>An edited cell keeps its editor open while its value does not match the column's RegEx mask.</summary>
+        Private Sub OnCellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs)
+            If _binding OrElse Not Grid.IsCurrentCellInEditMode OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= _shownColumns.Count Then Return
+            Dim edit As RepositoryItemTextEdit = TryCast(_shownColumns(e.ColumnIndex).ColumnEdit, RepositoryItemTextEdit)
+            If edit IsNot Nothing AndAlso Not edit.Mask.Accepts(Convert.ToString(e.FormattedValue)) Then e.Cancel = True
+        End Sub
+
+        Private Sub OnEditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
+            If TypeOf e.Control Is ComboBox Then DevExpress.XtraEditors.DrawItems.Own(CType(e.Control, ComboBox))
+        End Sub
 
         Private Sub OnDataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
             MessageBox.Show(e.Exception.Message)
@@ -441,11 +456,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return args.Valid
         End Function
 
-        ''' <summary>Ends the edit of the focused row, as leaving it does; a row that fails ValidateRow stays open.</summary>
+        ''' <summary>Ends the edit of the focused row, as leaving it does; a cell its mask refuses or a row that fails ValidateRow stays open.</summary>
         Friend Function CommitRow() As Boolean
             If _view Is Nothing Then Return True
             Try
-                Grid.EndEdit()
+                If Not Grid.EndEdit() Then Return False
             Catch ex As Exception
             End Try
             For Each drv As DataRowView In _view

@@ -5,6 +5,7 @@ Public Class AssetChangeTests
         Exec("delete AS_ASSET_TRANSFER where ASSET_CODE like '01TD%'")
         Exec("delete AS_ASSET_ITEM where ASSET_CODE like '01TD%'")
         Exec("insert into AS_ASSET_DEPARTMENT (DEPARTMENT_ID, DEPARTMENT_NAME) values ('D1', 'Accounting'), ('D2', 'Sales') on conflict do nothing")
+        Exec("insert into AS_ASSET_GROUP (ASSET_TYPE, ASSET_GROUP, ASSET_GROUP_DESC) values ('1', 'TD000001', 'Vehicles') on conflict do nothing")
         Exec("insert into AS_ASSET_ITEM (ASSET_CODE, ASSET_TYPE, ASSET_GROUP, DEPARTMENT_ID, DESCRIPTION, DEPRE_FLAG, REPORT_DP_FLAG) values " &
              "('01TD000001-0001', '1', 'TD000001', 'D1', 'Car', '*', null), ('01TD000001-0002', '1', 'TD000001', 'D1', 'Van', '*', '*'), " &
              "('01TD000001-0003', '1', 'TD000001', 'D1', 'Paper', null, null)")

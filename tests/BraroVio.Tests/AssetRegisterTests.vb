@@ -82,6 +82,8 @@ Public Class AssetRegisterTests
                    f.TbxPrice.Text = "1"
                    f.TbxLife.Text = "1"
                    Click(f.BtnSave)
+                   ' The code box, which its group's mask refuses, keeps the focus until emptied.
+                   f.TbxAssetCode.Text = ""
                    f.Close()
                End Sub)
         Assert.Equal(New String() {"กรอกหมวดทรัพย์สินในรหัสทรัพย์สินไม่ถูกต้อง"}, Ui.Messages.ToArray())

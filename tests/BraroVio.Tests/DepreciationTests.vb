@@ -8,6 +8,7 @@ Public Class DepreciationTests
         Exec("delete AS_ASSET_DEPRE_LOCK where [YEAR] = '2024'")
         Exec("delete AS_ASSET_YEAR")
         Exec("insert into AS_ASSET_YEAR (ASSET_YEAR) values ('2024')")
+        Exec("insert into AS_ASSET_GROUP (ASSET_TYPE, ASSET_GROUP, ASSET_GROUP_DESC) values ('1', 'TF000001', 'Tools') on conflict do nothing")
         Exec("insert into AS_ASSET_ITEM (ASSET_CODE, ASSET_TYPE, ASSET_GROUP, DEPARTMENT_ID, DESCRIPTION, PRICE, LIFE, RATE, BEGIN_DATE, DEPRE_FLAG, STATUS) values " &
              "('01TF000001-0001', '1', 'TF000001', 'D1', 'Lathe', 36500, 10, 10, '2024-01-01', '*', '0'), " &
              "('01TF000001-0002', '1', 'TF000001', 'D1', 'Drill', 730, 1, 100, '2024-01-01', '*', '0'), " &

@@ -50,6 +50,32 @@ Public Class ReferenceScreenMoreTests
     End Sub
 
     <Fact>
+    Public Sub RegExMasksRefuseWhatTheyDoNotMatchInACellAndInABox()
+        Exec("delete AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009')")
+        Exec("insert into AS_ASSET_GROUP (ASSET_TYPE, ASSET_GROUP, ASSET_GROUP_DESC) values ('1', 'MVX00001', 'renamed')")
+        Ui.ClearMessages()
+        Dim dateBoxKeptTheFocus As Boolean
+        Ui.Run(Sub()
+                   Dim f As AS001 = OpenFromMenu(Of AS001)("mnuAS001")
+                   f.GridView1.FocusedRowHandle = f.GridView1.LocateByValue(0, f.GridView1.Columns("ASSET_GROUP"), "MVX00001")
+                   TypeInCell(f.GridControl1, "ASSET_GROUP", "mv x9")
+                   Click(f.BtnSave)
+                   TypeInCell(f.GridControl1, "ASSET_GROUP", "MVX00009")
+                   Click(f.BtnSave)
+                   f.Close()
+                   Dim a As A001 = OpenFromMenu(Of A001)("mnuA001")
+                   TypeAndLeave(a.TbxBuyDate, "2024-03-10")
+                   dateBoxKeptTheFocus = a.TbxBuyDate.Focused
+                   a.TbxBuyDate.Text = ""
+                   a.Close()
+               End Sub)
+        Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อยแล้ว"}, Ui.Messages.ToArray())
+        Assert.Equal(1L, Exec("select count(*) from AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009')"))
+        Assert.Equal("MVX00009", Exec("select ASSET_GROUP from AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009')"))
+        Assert.True(dateBoxKeptTheFocus)
+    End Sub
+
+    <Fact>
     Public Sub AssetGroupsListByTypeAndKeepTheirPhoto()
         Exec("delete AS_ASSET_GROUP where ASSET_GROUP like 'TG%'")
         Ui.ClearMessages()
