@@ -482,7 +482,6 @@ Namespace DevExpress.XtraEditors
     Friend Module DrawItems
         Friend Sub Own(ByVal combo As ComboBox)
             combo.DrawMode = DrawMode.OwnerDrawFixed
-            RemoveHandler combo.DrawItem, AddressOf DrawItem
             AddHandler combo.DrawItem, AddressOf DrawItem
         End Sub
 

@@ -322,7 +322,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 RemoveHandler dgv.CellDoubleClick, AddressOf OnCellDoubleClick
                 RemoveHandler dgv.DataError, AddressOf OnDataError
                 RemoveHandler dgv.CellValidating, AddressOf OnCellValidating
-                RemoveHandler dgv.EditingControlShowing, AddressOf OnEditingControlShowing
                 If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf OnListChanged
                 _table = table
                 _view = If(table Is Nothing, Nothing, New DataView(table))
@@ -342,7 +341,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 AddHandler dgv.CellDoubleClick, AddressOf OnCellDoubleClick
                 AddHandler dgv.DataError, AddressOf OnDataError
                 AddHandler dgv.CellValidating, AddressOf OnCellValidating
-                AddHandler dgv.EditingControlShowing, AddressOf OnEditingControlShowing
                 If _view IsNot Nothing Then AddHandler _view.ListChanged, AddressOf OnListChanged
             Finally
                 _binding = False
@@ -383,10 +381,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _binding OrElse Not Grid.IsCurrentCellInEditMode OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= _shownColumns.Count Then Return
             Dim edit As RepositoryItemTextEdit = TryCast(_shownColumns(e.ColumnIndex).ColumnEdit, RepositoryItemTextEdit)
             If edit IsNot Nothing AndAlso Not edit.Mask.Accepts(Convert.ToString(e.FormattedValue)) Then e.Cancel = True
-        End Sub
-
-        Private Sub OnEditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs)
-            If TypeOf e.Control Is ComboBox Then DevExpress.XtraEditors.DrawItems.Own(CType(e.Control, ComboBox))
         End Sub
 
         Private Sub OnDataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
