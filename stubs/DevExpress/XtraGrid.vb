@@ -32,10 +32,39 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property Buttons As New NavigatorButtons
     End Class
 
+    ''' <summary>
+    ''' The grid's DataGridView. Mono's EndEdit ends the row's edit even when a cell refuses its value,
+    ''' which fails a new row whose key is still empty: a key, a click in the grid and leaving it first
+    ''' ask the view, and a value that the column's mask refuses keeps its editor and the focus.
+    ''' </summary>
+    Friend Class MaskedDataGridView
+        Inherits DataGridView
+
+        Private Function EditRefused() As Boolean
+            Dim view As ColumnView = TryCast(CType(Parent, GridControl).MainView, ColumnView)
+            If view Is Nothing OrElse Not view.EditRefused() Then Return False
+            EditingControl.Focus()
+            Return True
+        End Function
+
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            If e.KeyCode <> Keys.Escape AndAlso EditRefused() Then Return True
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not EditRefused() Then MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If Not EditRefused() Then MyBase.OnLeave(e)
+        End Sub
+    End Class
+
     Public Class GridControl
         Inherits UserControl
         Implements ISupportInitialize
-        Friend ReadOnly Grid As New DataGridView
+        Friend ReadOnly Grid As New MaskedDataGridView
         Private ReadOnly _navigator As New GridControlNavigator
         Private _dataSource As Object
         Private _dataMember As String = ""
@@ -378,10 +407,19 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>An edited cell keeps its editor open while its value does not match the column's RegEx mask.</summary>
         Private Sub OnCellValidating(ByVal sender As Object, ByVal e As DataGridViewCellValidatingEventArgs)
-            If _binding OrElse Not Grid.IsCurrentCellInEditMode OrElse e.ColumnIndex < 0 OrElse e.ColumnIndex >= _shownColumns.Count Then Return
-            Dim edit As RepositoryItemTextEdit = TryCast(_shownColumns(e.ColumnIndex).ColumnEdit, RepositoryItemTextEdit)
-            If edit IsNot Nothing AndAlso Not edit.Mask.Accepts(Convert.ToString(e.FormattedValue)) Then e.Cancel = True
+            If Not _binding AndAlso Grid.IsCurrentCellInEditMode AndAlso Refuses(e.ColumnIndex, e.FormattedValue) Then e.Cancel = True
         End Sub
+
+        Private Function Refuses(ByVal columnIndex As Integer, ByVal value As Object) As Boolean
+            If columnIndex < 0 OrElse columnIndex >= _shownColumns.Count Then Return False
+            Dim edit As RepositoryItemTextEdit = TryCast(_shownColumns(columnIndex).ColumnEdit, RepositoryItemTextEdit)
+            Return edit IsNot Nothing AndAlso Not edit.Mask.Accepts(Convert.ToString(value))
+        End Function
+
+        ''' <summary>Whether the cell being edited holds a value that its column's mask refuses.</summary>
+        Friend Function EditRefused() As Boolean
+            Return Grid.IsCurrentCellInEditMode AndAlso Refuses(Grid.CurrentCell.ColumnIndex, Grid.CurrentCell.EditedFormattedValue)
+        End Function
 
         Private Sub OnDataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
             MessageBox.Show(e.Exception.Message)
@@ -454,7 +492,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Function CommitRow() As Boolean
             If _view Is Nothing Then Return True
             Try
-                If Not Grid.EndEdit() Then Return False
+                If EditRefused() OrElse Not Grid.EndEdit() Then Return False
             Catch ex As Exception
             End Try
             For Each drv As DataRowView In _view

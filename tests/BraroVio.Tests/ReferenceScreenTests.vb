@@ -51,16 +51,29 @@ Public Class ReferenceScreenMoreTests
 
     <Fact>
     Public Sub RegExMasksRefuseWhatTheyDoNotMatchInACellAndInABox()
-        Exec("delete AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009')")
+        Exec("delete AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009', 'NRZ00001')")
         Exec("insert into AS_ASSET_GROUP (ASSET_TYPE, ASSET_GROUP, ASSET_GROUP_DESC) values ('1', 'MVX00001', 'renamed')")
         Ui.ClearMessages()
-        Dim dateBoxKeptTheFocus As Boolean
+        Dim dateBoxKeptTheFocus, newRowKeptItsEditor As Boolean
+        Dim rowsBefore, rowsAfterTab As Integer
         Ui.Run(Sub()
                    Dim f As AS001 = OpenFromMenu(Of AS001)("mnuAS001")
                    f.GridView1.FocusedRowHandle = f.GridView1.LocateByValue(0, f.GridView1.Columns("ASSET_GROUP"), "MVX00001")
                    TypeInCell(f.GridControl1, "ASSET_GROUP", "mv x9")
                    Click(f.BtnSave)
                    TypeInCell(f.GridControl1, "ASSET_GROUP", "MVX00009")
+                   Click(f.BtnSave)
+                   rowsBefore = f.DataTable1.Rows.Count
+                   ClickNavigator(f.GridControl1, "Append")
+                   Dim dgv As DataGridView = GridOf(f.GridControl1)
+                   dgv.BeginEdit(True)
+                   dgv.EditingControl.Text = "mv x9"
+                   PressKey(dgv.EditingControl, Keys.Tab)
+                   newRowKeptItsEditor = dgv.IsCurrentCellInEditMode AndAlso dgv.EditingControl.Text = "mv x9"
+                   rowsAfterTab = f.DataTable1.Rows.Count
+                   dgv.EditingControl.Text = "NRZ00001"
+                   PressKey(dgv.EditingControl, Keys.Tab)
+                   TypeInCell(f.GridControl1, "ASSET_GROUP_DESC", "tabbed")
                    Click(f.BtnSave)
                    f.Close()
                    Dim a As A001 = OpenFromMenu(Of A001)("mnuA001")
@@ -69,9 +82,12 @@ Public Class ReferenceScreenMoreTests
                    a.TbxBuyDate.Text = ""
                    a.Close()
                End Sub)
-        Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อยแล้ว"}, Ui.Messages.ToArray())
+        Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อยแล้ว", "บันทึกข้อมูลเรียบร้อยแล้ว"}, Ui.Messages.ToArray())
         Assert.Equal(1L, Exec("select count(*) from AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009')"))
         Assert.Equal("MVX00009", Exec("select ASSET_GROUP from AS_ASSET_GROUP where ASSET_GROUP in ('MVX00001', 'mv x9', 'MVX00009')"))
+        Assert.True(newRowKeptItsEditor)
+        Assert.Equal(rowsBefore, rowsAfterTab)
+        Assert.Equal(1L, Exec("select count(*) from AS_ASSET_GROUP where ASSET_TYPE = '1' and ASSET_GROUP = 'NRZ00001' and ASSET_GROUP_DESC = 'tabbed' and USER_ID = 'SCREENS'"))
         Assert.True(dateBoxKeptTheFocus)
     End Sub
 

@@ -50,6 +50,12 @@ Public Module Screens
         dgv.EndEdit()
     End Sub
 
+    ''' <summary>Presses a key in a control as the message loop hands it on, so that the control and its parents handle it.</summary>
+    Public Sub PressKey(ByVal control As Control, ByVal key As Keys)
+        Dim down As Message = Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero)
+        control.PreProcessMessage(down)
+    End Sub
+
     ''' <summary>Clicks a button as the mouse does: the focus moves to it first, and a control that refuses to let it go cancels the click.</summary>
     Public Sub Click(ByVal button As Button)
         button.Select()
