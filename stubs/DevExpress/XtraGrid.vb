@@ -36,28 +36,76 @@ Namespace DevExpress.XtraGrid
     ''' The grid's DataGridView. Mono's EndEdit ends the row's edit even when a cell refuses its value,
     ''' which fails a new row whose key is still empty: a key, a click in the grid and leaving it first
     ''' ask the view, and a value that the column's mask refuses keeps its editor and the focus.
+    ''' Mono raises no RowValidating either: a key or a click that moves to another row first ends the
+    ''' row as CommitRow does, and Escape outside an editor cancels the changes of the row.
     ''' </summary>
     Friend Class MaskedDataGridView
         Inherits DataGridView
+        Private _keyMove, _rowKept As Boolean
+
+        Private ReadOnly Property View As ColumnView
+            Get
+                Return TryCast(CType(Parent, GridControl).MainView, ColumnView)
+            End Get
+        End Property
 
         Private Function EditRefused() As Boolean
-            Dim view As ColumnView = TryCast(CType(Parent, GridControl).MainView, ColumnView)
-            If view Is Nothing OrElse Not view.EditRefused() Then Return False
+            If View Is Nothing OrElse Not View.EditRefused() Then Return False
             EditingControl.Focus()
             Return True
         End Function
 
+        ''' <summary>Whether the focus may move to the given row: leaving the current row ends it first.</summary>
+        Private Function LeavesRow(ByVal rowIndex As Integer) As Boolean
+            If CurrentCell Is Nothing OrElse rowIndex = CurrentCell.RowIndex OrElse View Is Nothing OrElse View.CommitRow() Then Return True
+            ' The closed message gives the focus back to the closed editor: the grid takes it.
+            Focus()
+            Return False
+        End Function
+
         Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
-            If e.KeyCode <> Keys.Escape AndAlso EditRefused() Then Return True
-            Return MyBase.ProcessDataGridViewKey(e)
+            If e.KeyCode = Keys.Escape Then
+                If IsCurrentCellInEditMode OrElse View Is Nothing Then Return MyBase.ProcessDataGridViewKey(e)
+                View.CancelRowEdit()
+                Return True
+            End If
+            If EditRefused() Then Return True
+            _keyMove = True
+            _rowKept = False
+            Try
+                Return MyBase.ProcessDataGridViewKey(e)
+            Finally
+                _keyMove = False
+                ' A refused move clears the selection: the kept row shows as focused again.
+                If _rowKept Then CurrentRow.Selected = True
+            End Try
+        End Function
+
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            Dim byKey As Boolean = _keyMove
+            _keyMove = False
+            If byKey AndAlso Not LeavesRow(rowIndex) Then
+                _rowKept = True
+                Return False
+            End If
+            Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-            If Not EditRefused() Then MyBase.OnMouseDown(e)
+            Dim hit As HitTestInfo = HitTest(e.X, e.Y)
+            If EditRefused() OrElse (hit.Type = DataGridViewHitTestType.Cell AndAlso Not LeavesRow(hit.RowIndex)) Then Return
+            MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             If Not EditRefused() Then MyBase.OnLeave(e)
+        End Sub
+
+        ''' <summary>Mono writes an edited cell straight into its row: the row's edit begins with the cell's, so that leaving the row may still be refused and Escape undoes it.</summary>
+        Protected Overrides Sub OnCellBeginEdit(ByVal e As DataGridViewCellCancelEventArgs)
+            MyBase.OnCellBeginEdit(e)
+            Dim drv As DataRowView = TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView)
+            If Not e.Cancel AndAlso drv IsNot Nothing Then drv.BeginEdit()
         End Sub
     End Class
 
@@ -345,7 +393,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             _binding = True
             Try
                 RemoveHandler dgv.CurrentCellChanged, AddressOf OnCurrentCellChanged
-                RemoveHandler dgv.RowValidating, AddressOf OnRowValidating
                 RemoveHandler dgv.CellValueChanged, AddressOf OnCellValueChanged
                 RemoveHandler dgv.CellClick, AddressOf OnCellClick
                 RemoveHandler dgv.CellDoubleClick, AddressOf OnCellDoubleClick
@@ -364,7 +411,6 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Next
                 dgv.DataSource = _view
                 AddHandler dgv.CurrentCellChanged, AddressOf OnCurrentCellChanged
-                AddHandler dgv.RowValidating, AddressOf OnRowValidating
                 AddHandler dgv.CellValueChanged, AddressOf OnCellValueChanged
                 AddHandler dgv.CellClick, AddressOf OnCellClick
                 AddHandler dgv.CellDoubleClick, AddressOf OnCellDoubleClick
@@ -474,13 +520,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
         End Sub
 
-        Private Sub OnRowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-            If _binding OrElse _view Is Nothing OrElse e.RowIndex < 0 OrElse e.RowIndex >= _view.Count Then Return
-            Dim drv As DataRowView = _view(e.RowIndex)
-            If Not (drv.IsNew OrElse drv.IsEdit OrElse Grid.IsCurrentRowDirty) Then Return
-            If Not IsRowValid(drv) Then e.Cancel = True
-        End Sub
-
         Private Function IsRowValid(ByVal drv As DataRowView) As Boolean
             Dim args As New ValidateRowEventArgs(drv)
             RaiseEvent ValidateRow(Me, args)
@@ -488,7 +527,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return args.Valid
         End Function
 
-        ''' <summary>Ends the edit of the focused row, as leaving it does; a cell its mask refuses or a row that fails ValidateRow stays open.</summary>
+        ''' <summary>Ends the edit of the focused row, as leaving it does; a cell its mask refuses, or a row that fails ValidateRow or its table's constraints, stays open.</summary>
         Friend Function CommitRow() As Boolean
             If _view Is Nothing Then Return True
             Try
@@ -498,10 +537,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             For Each drv As DataRowView In _view
                 If drv.IsNew OrElse drv.IsEdit Then
                     If Not IsRowValid(drv) Then Return False
-                    Dim wasAdded As Boolean = drv.IsNew AndAlso _focused = NewItemRowHandle
+                    Dim isNew As Boolean = drv.IsNew
+                    Dim wasAdded As Boolean = isNew AndAlso _focused = NewItemRowHandle
                     _committing = True
                     Try
                         drv.EndEdit()
+                        ' Mono's DataView tells of the added row again here, and its grid would show it twice.
+                        If isNew Then CType(Grid.BindingContext(_view), CurrencyManager).Refresh()
+                    Catch ex As DataException
+                        ' A code that is already there: a new row stays open, a stored one takes back its values.
+                        MessageBox.Show(ex.Message)
+                        Return False
                     Finally
                         _committing = False
                     End Try
@@ -563,6 +609,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim cm As CurrencyManager = TryCast(Grid.BindingContext(_view), CurrencyManager)
             If cm IsNot Nothing Then cm.AddNew() Else _view.AddNew()
             SetFocus(NewItemRowHandle)
+        End Sub
+
+        ''' <summary>Cancels the changes of the focused row, as Escape does outside an editor; a new row goes.</summary>
+        Friend Sub CancelRowEdit()
+            Dim drv As DataRowView = RowView(_focused)
+            If drv IsNot Nothing AndAlso (drv.IsNew OrElse drv.IsEdit) Then drv.CancelEdit()
+            Grid.Invalidate()
         End Sub
 
         Friend Sub RemoveFocusedRow()

@@ -36,16 +36,28 @@ Public Class ReferenceScreenMoreTests
     Public Sub DepartmentWithoutCodeIsRefusedWithItsMessage()
         Exec("delete AS_ASSET_DEPARTMENT where DEPARTMENT_ID like 'DEP%'")
         Ui.ClearMessages()
+        Dim rowsBefore, rowsAfterUp As Integer
+        Dim restored As Object = Nothing
         Ui.Run(Sub()
                    Dim f As AS010 = OpenFromMenu(Of AS010)("mnuAS010")
+                   rowsBefore = f.DataTable1.Rows.Count
                    ClickNavigator(f.GridControl1, "Append")
                    TypeInCell(f.GridControl1, "DEPARTMENT_NAME", "no code")
+                   PressKey(GridOf(f.GridControl1), Keys.Up)
+                   rowsAfterUp = f.DataTable1.Rows.Count
                    Click(f.BtnSave)
                    TypeInCell(f.GridControl1, "DEPARTMENT_ID", "DEP1")
                    Click(f.BtnSave)
+                   ' A stored row whose code is emptied is refused in the same way, and Escape brings its code back.
+                   TypeInCell(f.GridControl1, "DEPARTMENT_ID", "")
+                   PressKey(GridOf(f.GridControl1), Keys.Up)
+                   PressKey(GridOf(f.GridControl1), Keys.Escape)
+                   restored = f.GridView1.GetFocusedRowCellValue("DEPARTMENT_ID")
                    f.Close()
                End Sub)
-        Assert.Equal("รหัสแผนก ห้ามเป็นค่าว่าง ", Ui.Messages.First())
+        Assert.Equal(New String() {"รหัสแผนก ห้ามเป็นค่าว่าง ", "รหัสแผนก ห้ามเป็นค่าว่าง ", "บันทึกข้อมูลเรียบร้อยแล้ว", "รหัสแผนก ห้ามเป็นค่าว่าง "}, Ui.Messages.ToArray())
+        Assert.Equal(rowsBefore, rowsAfterUp)
+        Assert.Equal("DEP1", restored)
         Assert.Equal("no code", Exec("select DEPARTMENT_NAME from AS_ASSET_DEPARTMENT where DEPARTMENT_ID = 'DEP1'"))
     End Sub
 

@@ -53,7 +53,8 @@ Public Module Screens
     ''' <summary>Presses a key in a control as the message loop hands it on, so that the control and its parents handle it.</summary>
     Public Sub PressKey(ByVal control As Control, ByVal key As Keys)
         Dim down As Message = Message.Create(control.Handle, &H100, New IntPtr(key), IntPtr.Zero)
-        control.PreProcessMessage(down)
+        ' What pre-processing leaves, such as an arrow key, goes on to the control's window procedure.
+        If Not control.PreProcessMessage(down) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {down})
     End Sub
 
     ''' <summary>Clicks a button as the mouse does: the focus moves to it first, and a control that refuses to let it go cancels the click.</summary>
