@@ -107,6 +107,16 @@ Namespace DevExpress.XtraGrid
             Dim drv As DataRowView = TryCast(Rows(e.RowIndex).DataBoundItem, DataRowView)
             If Not e.Cancel AndAlso drv IsNot Nothing Then drv.BeginEdit()
         End Sub
+
+        ''' <summary>Mono's look-up editor opens on the item its list last showed: it opens on the cell's own value, which closing it unchosen keeps.</summary>
+        Protected Overrides Sub OnEditingControlShowing(ByVal e As DataGridViewEditingControlShowingEventArgs)
+            Dim combo As ComboBox = TryCast(e.Control, ComboBox)
+            If combo IsNot Nothing Then
+                combo.SelectedValue = CurrentCell.Value
+                If Not Equals(combo.SelectedValue, CurrentCell.Value) Then combo.SelectedIndex = -1
+            End If
+            MyBase.OnEditingControlShowing(e)
+        End Sub
     End Class
 
     Public Class GridControl

@@ -96,6 +96,12 @@ Public Class AssetChangeTests
                    listed = Codes("01TD", f.DataTable1)
                    f.BandedGridView1.FocusedRowHandle = f.BandedGridView1.LocateByValue(0, f.BandedGridView1.Columns("ASSET_CODE"), "01TD000001-0002")
                    TypeInCell(f.GridControl1, "DEPARTMENT_ID", "D2")
+                   ' A click into another row's look-up cell and out again chooses nothing.
+                   f.BandedGridView1.FocusedRowHandle = f.BandedGridView1.LocateByValue(0, f.BandedGridView1.Columns("ASSET_CODE"), "01TD000001-0001")
+                   Dim dgv As DataGridView = GridOf(f.GridControl1)
+                   dgv.CurrentCell = dgv.CurrentRow.Cells(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "DEPARTMENT_ID").Index)
+                   dgv.BeginEdit(True)
+                   dgv.EndEdit()
                    Click(f.BtnSave)
                    f.Close()
                End Sub)
