@@ -732,10 +732,36 @@ Namespace DevExpress.XtraEditors
         Public Property SuperTip As SuperToolTip
     End Class
 
+    ''' <summary>A label that sizes itself to its caption (Default, Horizontal), fits its height to the caption at its width (Vertical) or keeps its size (None).</summary>
     Public Class LabelControl
         Inherits Label
+        Private _autoSizeMode As LabelAutoSizeMode
         Public ReadOnly Property Appearance As New AppearanceObject
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
+
         Public Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return _autoSizeMode
+            End Get
+            Set(ByVal value As LabelAutoSizeMode)
+                _autoSizeMode = value
+                AutoSize = value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal
+            End Set
+        End Property
+
+        Protected Overrides Sub SetBoundsCore(ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal specified As BoundsSpecified)
+            If _autoSizeMode = LabelAutoSizeMode.Vertical Then height = TextRenderer.MeasureText(Text, Font, New Size(width, 0), TextFormatFlags.WordBreak).Height
+            MyBase.SetBoundsCore(x, y, width, height, specified)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            MyBase.OnTextChanged(e)
+            ' SetBoundsCore measures the height again.
+            If _autoSizeMode = LabelAutoSizeMode.Vertical Then Height = 0
+        End Sub
     End Class
 
     Public Class PanelControl
@@ -818,9 +844,21 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>The designer adds a panel's controls before it sizes the panels: they are laid out, anchored to the panel's edges, once the panels have their size.</summary>
         Public Shadows Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Panel1.SuspendLayout()
+            Panel2.SuspendLayout()
         End Sub
         Public Shadows Sub EndInit() Implements ISupportInitialize.EndInit
+            For Each panel As SplitterPanel In {Panel1, Panel2}
+                For Each c As Control In panel.Controls
+                    ' Setting the anchor again measures the control's distances to the panel's edges now.
+                    Dim anchor As AnchorStyles = c.Anchor
+                    c.Anchor = AnchorStyles.None
+                    c.Anchor = anchor
+                Next
+                panel.ResumeLayout()
+            Next
         End Sub
     End Class
 End Namespace

@@ -94,7 +94,14 @@ Namespace DevExpress.XtraGrid
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             Dim hit As HitTestInfo = HitTest(e.X, e.Y)
             If EditRefused() OrElse (hit.Type = DataGridViewHitTestType.Cell AndAlso Not LeavesRow(hit.RowIndex)) Then Return
+            ' Mono's move to a row Ctrl+clicked selects it alone, then the Ctrl toggles it off: the rows selected before stay, and the clicked one toggles.
+            Dim kept As List(Of DataGridViewRow) = If(MultiSelect AndAlso ModifierKeys = Keys.Control AndAlso hit.Type = DataGridViewHitTestType.Cell, SelectedRows.Cast(Of DataGridViewRow).ToList(), Nothing)
             MyBase.OnMouseDown(e)
+            If kept Is Nothing Then Return
+            For Each row As DataGridViewRow In kept
+                row.Selected = True
+            Next
+            Rows(hit.RowIndex).Selected = Not kept.Contains(Rows(hit.RowIndex))
         End Sub
 
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)

@@ -51,8 +51,10 @@ Public Class AssetChangeTests
         Seed()
         Ui.ClearMessages()
         Dim fixedAfter, consumableAfter As String()
+        Dim shown As Boolean
         Ui.Run(Sub()
                    Dim f As AS006 = OpenFromMenu(Of AS006)("mnuAS006")
+                   shown = f.SplitContainerControl1.Panel1.ClientRectangle.Contains(f.BtnToConsume.Bounds)
                    GridOf(f.GridControl1).ClearSelection()
                    Click(f.BtnToConsume)
                    SelectCodes(f.GridControl1, f.BandedGridView1, "01TD000001-0002")
@@ -63,6 +65,7 @@ Public Class AssetChangeTests
                    consumableAfter = Codes("01TD", f.DataTable2)
                    f.Close()
                End Sub)
+        Assert.True(shown, "Change to Consumable Asset lies outside its panel")
         Assert.Equal(New String() {"กรุณาเลือก ทรัพย์สินที่ต้องการโอนในตารางด้านบนก่อน", "เปลี่ยนประเภทเรียบร้อยแล้ว", "เปลี่ยนประเภทเรียบร้อยแล้ว"}, Ui.Messages.ToArray())
         Assert.Equal(New String() {"01TD000001-0001", "01TD000001-0003"}, fixedAfter)
         Assert.Equal(New String() {"01TD000001-0002"}, consumableAfter)

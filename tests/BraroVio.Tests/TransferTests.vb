@@ -14,8 +14,10 @@ Public Class TransferTests
         Seed()
         Ui.ClearMessages()
         Dim left, pending, leftAfterCancel As String()
+        Dim shown As Boolean
         Ui.Run(Sub()
                    Dim f As AS002 = OpenFromMenu(Of AS002)("mnuAS002")
+                   shown = f.SplitContainerControl1.Panel1.ClientRectangle.Contains(f.LueDepartCode.Bounds)
                    Choose(f.LueDepartCode, "D1")
                    Choose(f.LueDepartCode_OUT, "D1")
                    Click(f.BtnCheckOut)
@@ -32,6 +34,7 @@ Public Class TransferTests
                    leftAfterCancel = Codes("01TC", f.DataTable1)
                    f.Close()
                End Sub)
+        Assert.True(shown, "the source department lies outside its panel")
         Assert.Equal(New String() {"แผนกที่ต้องการโอนไป ห้ามเป็นแผนกเดิม", "โอนออกเรียบร้อยแล้ว"}, Ui.Messages.Take(2).ToArray())
         Assert.Equal(New String() {"01TC000001-0002"}, left)
         Assert.Equal(New String() {"01TC000001-0001", "01TC000001-0003"}, pending)
