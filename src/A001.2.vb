@@ -279,8 +279,11 @@ Partial Public Class A001
             myAssetCodeFormat = myAssetCodeFormat & "0"
         Next
         myLastAssetCode = GetLastAssetCode()
-        ' This needs at least 15 characters back from GetLastAssetCode; an empty result makes
-        ' Substring throw.
+        ' This needs at least 15 characters back from GetLastAssetCode; with fewer, the code is
+        ' left as it is.
+        If myLastAssetCode.Length < 15 Then
+            Exit Sub
+        End If
         myOldAssetCode = myLastAssetCode.Substring(0, 11)
         ' For example, a last code ending in 0041 gives 42, which is written as 0042. After 9999
         ' the result is 10000, which is five digits and no longer fits the mask.

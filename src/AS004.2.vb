@@ -261,6 +261,10 @@ Partial Public Class AS004
 
             'Get LastAsset Code from Database
             LastAssetCode = GetLastAssetCode()
+            ' With fewer than 15 characters, as when the look-up failed, the code is left as it is.
+            If LastAssetCode.Length < 15 Then
+                Exit Sub
+            End If
             'Concatenate left string and right string. the right must increase by 1
             NewAssetCode = LastAssetCode.Substring(0, 11) & (Val(LastAssetCode.Substring(11, 4)) + 1).ToString(NumberFormat)
             TbxAssetCode.Text = NewAssetCode
