@@ -69,7 +69,11 @@ Partial Public Class A001
             ' The expiry date is the first-use date plus the life in years, less one day. For
             ' example, first use 01/01/2020 with life 5 gives expiry 31/12/2024. It is parsed with
             ' the en-US culture and written back as dd/MM/yyyy.
-            tmpDate = DateTime.Parse(ThDate2DBDate(TbxFirstUseDate.Text), New CultureInfo("en-us"))
+            Try
+                tmpDate = DateTime.Parse(ThDate2DBDate(TbxFirstUseDate.Text), New CultureInfo("en-us"))
+            Catch ex As FormatException
+                Exit Sub
+            End Try
             ' The day is taken off before the years are added, so for a 29/02 first use the order
             ' matters. With life 1: 29/02/2020 becomes 28/02/2020, then 28/02/2021. Adding the
             ' year first would give 27/02/2021.
@@ -86,11 +90,10 @@ Partial Public Class A001
         If Val(TbxLife.Text) = 0 Then
             TbxLife.Text = "1"
         End If
-        If TbxFirstUseDate.Text <> "" And TbxLife.Text <> "" Then
-            Dim tmpDate As Date
+        Dim tmpDate As Date
+        If TbxFirstUseDate.Text <> "" And TbxLife.Text <> "" AndAlso DateTime.TryParse(ThDate2DBDate(TbxFirstUseDate.Text), New CultureInfo("en-us"), DateTimeStyles.None, tmpDate) Then
             Dim tmpDate2 As Date
 
-            tmpDate = DateTime.Parse(ThDate2DBDate(TbxFirstUseDate.Text), New CultureInfo("en-us"))
             tmpDate2 = tmpDate.AddDays(-1)
             tmpDate2 = tmpDate2.AddYears(Val(TbxLife.Text))
 

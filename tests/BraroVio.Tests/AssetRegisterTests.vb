@@ -49,6 +49,10 @@ Public Class AssetRegisterTests
                    Choose(f.LueAssetGroup, "TA000002")
                    f.TbxAssetCode.Text = "01TA000002-0002"
                    f.TbxPrice.Text = "12500.50"
+                   ' 31/02 passes the mask but is no date: leaving either box fills in no expiry.
+                   TypeAndLeave(f.TbxFirstUseDate, "31/02/2024")
+                   TypeAndLeave(f.TbxLife, "4")
+                   TypeAndLeave(f.TbxFirstUseDate, "31/02/2024")
                    TypeAndLeave(f.TbxFirstUseDate, "01/02/2024")
                    TypeAndLeave(f.TbxLife, "4")
                    Click(f.BtnSave)
