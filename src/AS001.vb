@@ -142,16 +142,16 @@ Public Class AS001
 
     Private Sub ImageBox1_AfterOpenImage() Handles ImageBox1.AfterOpenImage
         If GridView1.FocusedRowHandle <> -999999 Then
-            ' The view handle is mapped to a data source index because sorting in the grid changes
+            ' The data row is taken from the view handle because sorting in the grid changes
             ' handle order.
-            DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("PHOTO_ASSET") = ImageBox1.GetImageStream
+            GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("PHOTO_ASSET") = ImageBox1.GetImageStream
         End If
 
     End Sub
 
     Private Sub ImageBox1_OnClearImage() Handles ImageBox1.OnClearImage
         If GridView1.FocusedRowHandle <> -999999 Then
-            DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle)).Item("PHOTO_ASSET") = DBNull.Value
+            GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("PHOTO_ASSET") = DBNull.Value
         End If
     End Sub
 

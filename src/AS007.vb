@@ -415,7 +415,7 @@ Public Class AS007
         If e.RowHandle = -999998 Then
             dr_i = GridView1.GetDataRow(e.RowHandle)
         Else
-            dr_i = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
+            dr_i = GridView1.GetDataRow(e.RowHandle)
         End If
 
         ' Same calculation as the upper grid, so values edited after import stay consistent.
