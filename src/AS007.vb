@@ -181,6 +181,7 @@ Public Class AS007
     End Function
     Private Sub SaveAsset()
         Dim flagSave As Boolean = False
+        Dim codedRows As New System.Collections.Generic.List(Of DataRow)
 
         Try
             Sqlconn.Open()
@@ -234,6 +235,7 @@ Public Class AS007
             ' The parameters are built once and only their values change per row, so every row
             ' must carry every column named here.
             For Each dr As DataRow In DataTable1.Rows
+                If dr.RowState = DataRowState.Deleted OrElse dr("ASSET_CODE").ToString <> "" Then Continue For
                 com.Parameters("@ASSET_GROUP").Value = dr("ASSET_GROUP")
                 com.Parameters("@ASSET_TYPE").Value = dr("ASSET_TYPE")
                 com.Parameters("@AC_CODE").Value = dr("AC_CODE")
@@ -264,6 +266,7 @@ Public Class AS007
                 ' The procedure returns the new code through the output parameter. It is written
                 ' back so the lower grid shows it.
                 dr("ASSET_CODE") = com.Parameters("@ASSET_CODE").Value
+                codedRows.Add(dr)
             Next
 
             trans.Commit()
@@ -271,6 +274,9 @@ Public Class AS007
             MsgBox("บันทึกข้อมูลเรียบร้อย")
             BtnSave.Enabled = False
         Catch ex As Exception
+            For Each cr As DataRow In codedRows
+                cr("ASSET_CODE") = DBNull.Value
+            Next
             MsgBox(ex.Message)
         Finally
             Sqlconn.Close()
@@ -476,7 +482,9 @@ Public Class AS007
         For i As Integer = 0 To DataTable1.Rows.Count - 1
             ' ValidateRow comes before And so every row is checked and reports its messages. Focus
             ' ends on the last invalid row.
-            vFlag = ValidateRow(DataTable1.Rows(i), i) And vFlag
+            If DataTable1.Rows(i).RowState <> DataRowState.Deleted Then
+                vFlag = ValidateRow(DataTable1.Rows(i), i) And vFlag
+            End If
         Next
 
         If vFlag Then

@@ -48,6 +48,17 @@ Public Class PurchaseImportTests
                    expire = f.DataTable1.Rows(0)("EXPIRE_DATE").ToString
                    rate = f.DataTable1.Rows(0)("RATE").ToString
                    Click(f.BtnSave)
+                   ' The Chair line imported again: one of its two new rows is removed, the other saved.
+                   SelectOnly(f.GridControl1, 1)
+                   Click(f.BtnImport)
+                   f.GridView1.FocusedRowHandle = 3
+                   ClickNavigator(f.GridControl2, "Remove")
+                   f.GridView1.FocusedRowHandle = 2
+                   TypeInCell(f.GridControl2, "ASSET_TYPE", "5")
+                   TypeInCell(f.GridControl2, "ASSET_GROUP", "TB000001")
+                   TypeInCell(f.GridControl2, "DEPARTMENT_ID", "D1")
+                   TypeInCell(f.GridControl2, "LIFE", "5")
+                   Click(f.BtnSave)
                    codes = f.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_CODE").ToString).ToArray()
                    f.Close()
                End Sub)
@@ -56,7 +67,8 @@ Public Class PurchaseImportTests
         Assert.Equal(New String() {"Chairx1", "Chairx1"}, imported)
         Assert.Equal("09/01/2029", expire)
         Assert.Equal(20, Val(rate))
-        Assert.Equal(New String() {"05TB000001-0008", "05TB000001-0009"}, codes)
+        Assert.Equal(New String() {"05TB000001-0008", "05TB000001-0009", "05TB000001-0010"}, codes)
+        Assert.Equal(4L, Exec("select count(*) from AS_ASSET_ITEM where ASSET_GROUP = 'TB000001'"))
         Assert.Equal("Chair|1500.00|D1|*|2024-01-10", Exec("select DESCRIPTION || '|' || PRICE || '|' || DEPARTMENT_ID || '|' || DEPRE_FLAG || '|' || BUY_DATE from AS_ASSET_ITEM where ASSET_CODE = '05TB000001-0009'"))
     End Sub
 End Class
