@@ -345,8 +345,8 @@ Partial Public Class DP001
         ' A zero or non-numeric life becomes 1, because Val returns 0 for both, so the rate
         ' division below never divides by zero.
         If Val(TbxLife.Text) = 0 Then TbxLife.Text = "1"
-        If TbxFirstUseDate.Text <> "" And TbxLife.Text <> "" Then
-            Dim DateFirstUseDate As DateTime = Date.Parse(DateFunction.ThDate2DBDate(TbxFirstUseDate.Text), New CultureInfo("en-US"))
+        Dim DateFirstUseDate As DateTime
+        If TbxFirstUseDate.Text <> "" And TbxLife.Text <> "" AndAlso Date.TryParse(DateFunction.ThDate2DBDate(TbxFirstUseDate.Text), New CultureInfo("en-US"), DateTimeStyles.None, DateFirstUseDate) Then
             ' The day is taken off before the years are added, and the order matters on leap days.
             ' For first use 29/02/2020 and life 1, this gives 28/02/2020 then 28/02/2021; adding
             ' the year first would give 27/02/2021. Usually it is the day before the anniversary,

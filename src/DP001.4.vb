@@ -11,7 +11,7 @@ Partial Public Class DP001
         ' Recalculated only when both fields are filled.
         If TbxFirstUseDate.Text <> "" And TbxLife.Text <> "" Then
             Dim D As Date
-            D = Date.Parse(ThDate2DBDate(TbxFirstUseDate.Text), New System.Globalization.CultureInfo("en-US"))
+            If Not Date.TryParse(ThDate2DBDate(TbxFirstUseDate.Text), New System.Globalization.CultureInfo("en-US"), System.Globalization.DateTimeStyles.None, D) Then Exit Sub
             Dim D1 As Date
             ' Subtracting a day before adding years makes the life end the day before the
             ' anniversary: 01/01/2020 with life 5 gives 31/12/2024.
