@@ -180,8 +180,8 @@ Public Class DP002
 
                     Dim da As New SqlDataAdapter
                     da.SelectCommand = cmd
-                    ' Clears both Table1 and Table2, so the candidate list is also emptied once
-                    ' the procedure runs.
+                    ' Clears both Table1 and Table2, so the candidate list is emptied here and
+                    ' reloaded after the procedure runs.
                     DataSet1.Clear()
 
                     da.Fill(DataTable1)
@@ -192,6 +192,7 @@ Public Class DP002
                 Finally
                     Sqlconn.Close()
                 End Try
+                getTotalRecord()
             End If
         End If
 

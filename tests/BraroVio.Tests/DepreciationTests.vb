@@ -47,10 +47,14 @@ Public Class DepreciationTests
         Ui.Run(Sub()
                    Dim f As DP002 = OpenFromMenu(Of DP002)("mnuDP002")
                    RunMonth(f, "31/03/2025")
+                   ' Straight after the run, without leaving the code boxes.
+                   f.tbxDEPRE_DATE.Text = "28/02/2025"
+                   Click(f.BtnExecute)
                    RunMonth(f, "28/02/2025")
                    f.Close()
                End Sub)
         Assert.Equal("วันที่ประจำงวดต้องมากกว่าหรือเท่ากับ การประมวลผลครั้งล่าสุด", Ui.Messages.Last())
+        Assert.Equal(2, Ui.Messages.Where(Function(m) m = Ui.Messages.Last()).Count())
         Assert.Equal("730.00|E|2024-12-31", Exec("select D.AC_DEPRE || '|' || I.STATUS || '|' || I.DEPRE_DATE from AS_ASSET_DEPRE D join AS_ASSET_ITEM I on I.ASSET_CODE = D.ASSET_CODE where D.ASSET_CODE = '01TF000001-0002' and D.DEPRE_YEAR = '2024'"))
         Assert.Equal(0L, Exec("select count(*) from AS_ASSET_DEPRE where ASSET_CODE = '01TF000001-0002' and DEPRE_YEAR = '2025'"))
     End Sub
