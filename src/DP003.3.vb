@@ -43,7 +43,7 @@ Partial Public Class DP003
                                 "  AND AI.ASSET_CODE = @ASSET_CODE  " & _
                                 "  AND AI.DEPRE_FLAG = '*' "
             cmd.Parameters.AddWithValue("@ASSET_TYPE", CboAssetType1.AssetType)
-            cmd.Parameters.AddWithValue("@ASSET_CODE", TbxAssetCode.Text)
+            cmd.Parameters.AddWithValue("@ASSET_CODE", AssetCode)
             cmd.Parameters.AddWithValue("@ASSET_YEAR", TbxDepreYear.Text.Trim)
             Dim dr As SqlDataReader = cmd.ExecuteReader
             If dr.Read = True Then
