@@ -112,6 +112,7 @@ Public Class ImageBox
         GR = Graphics.FromImage(Btp)
         GR.InterpolationMode = InterpolationMode.HighQualityBicubic
         GR.DrawImage(InputImage, 0, 0, NewSize.Width, NewSize.Height)
+        GR.Dispose()
         Return Btp
     End Function
     Private Sub BtnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnOpen.Click
@@ -119,7 +120,9 @@ Public Class ImageBox
             Dim ImageFile As Image = Image.FromFile(OpenFileDialog1.FileName)
             ' Opened images are shrunk at once, so the control holds one over the limit only when
             ' it is set through Image or LoadImageFromStream.
-            PictureEdit1.Image = ResizeImage(ImageFile, Me.LimitSize)
+            Dim ResizedImage As Image = ResizeImage(ImageFile, Me.LimitSize)
+            PictureEdit1.Image = ResizedImage
+            If ResizedImage IsNot ImageFile Then ImageFile.Dispose()
             RaiseEvent AfterOpenImage()
         End If
     End Sub
