@@ -52,7 +52,7 @@ Partial Class A001
         Me.PanelControl2 = New DevExpress.XtraEditors.PanelControl
         Me.ImageBox1 = New BraroVio.ImageBox
         Me.CboAssetType1 = New BraroVio.CboAssetType
-        Me.SearixteVanGroup1 = New BraroVio.SearixteVanGroup
+        Me.SearchAssetGroup1 = New BraroVio.SearchAssetGroup
         Me.TbxLasetAssetCode = New DevExpress.XtraEditors.TextEdit
         Me.TextEdit15 = New DevExpress.XtraEditors.TextEdit
         Me.CbxDestroyed = New DevExpress.XtraEditors.CheckEdit
@@ -1032,7 +1032,7 @@ Partial Class A001
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PanelControl2.Controls.Add(Me.ImageBox1)
         Me.PanelControl2.Controls.Add(Me.CboAssetType1)
-        Me.PanelControl2.Controls.Add(Me.SearixteVanGroup1)
+        Me.PanelControl2.Controls.Add(Me.SearchAssetGroup1)
         Me.PanelControl2.Controls.Add(Me.TbxLasetAssetCode)
         Me.PanelControl2.Controls.Add(Me.TextEdit15)
         Me.PanelControl2.Controls.Add(Me.CbxDestroyed)
@@ -1107,12 +1107,12 @@ Partial Class A001
         Me.CboAssetType1.Size = New System.Drawing.Size(621, 32)
         Me.CboAssetType1.TabIndex = 0
         '
-        'SearixteVanGroup1
+        'SearchAssetGroup1
         '
-        Me.SearixteVanGroup1.Location = New System.Drawing.Point(642, 246)
-        Me.SearixteVanGroup1.Name = "SearixteVanGroup1"
-        Me.SearixteVanGroup1.Size = New System.Drawing.Size(139, 30)
-        Me.SearixteVanGroup1.TabIndex = 121
+        Me.SearchAssetGroup1.Location = New System.Drawing.Point(642, 246)
+        Me.SearchAssetGroup1.Name = "SearchAssetGroup1"
+        Me.SearchAssetGroup1.Size = New System.Drawing.Size(139, 30)
+        Me.SearchAssetGroup1.TabIndex = 121
         '
         'TbxLasetAssetCode
         '

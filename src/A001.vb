@@ -12,7 +12,7 @@ Partial Public Class A001
 
     Friend WithEvents LueLocationID As DevExpress.XtraEditors.LookUpEdit
     Friend WithEvents TextEdit13 As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents SearixteVanGroup1 As BraroVio.SearixteVanGroup
+    Friend WithEvents SearchAssetGroup1 As BraroVio.SearchAssetGroup
     Friend WithEvents CboAssetType1 As BraroVio.CboAssetType
     Friend WithEvents BtnLoadRef As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents ImageBox1 As BraroVio.ImageBox

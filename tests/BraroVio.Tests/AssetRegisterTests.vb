@@ -211,10 +211,10 @@ Public Class AssetRegisterTests
         Ui.Run(Sub()
                    Dim f As A001 = OpenFromMenu(Of A001)("mnuA001")
                    ' The search panel drops down from its box.
-                   f.SearixteVanGroup1.BtnSearixteVanGroup.Controls.OfType(Of Button).First().PerformClick()
-                   f.SearixteVanGroup1.TbxAssetGroupDesc.Text = "rint"
-                   Click(f.SearixteVanGroup1.BtnSearch)
-                   found = f.SearixteVanGroup1.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_GROUP").ToString).Where(Function(g) g.StartsWith("TA")).ToArray()
+                   f.SearchAssetGroup1.BtnSearchAssetGroup.Controls.OfType(Of Button).First().PerformClick()
+                   f.SearchAssetGroup1.TbxAssetGroupDesc.Text = "rint"
+                   Click(f.SearchAssetGroup1.BtnSearch)
+                   found = f.SearchAssetGroup1.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) r("ASSET_GROUP").ToString).Where(Function(g) g.StartsWith("TA")).ToArray()
                    f.Close()
                End Sub)
         Assert.Equal(New String() {"TA000002"}, found)

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class SearixteVanGroup
+Partial Class SearchAssetGroup
     Inherits System.Windows.Forms.UserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -47,7 +47,7 @@ Partial Class SearixteVanGroup
         Me.LabelControl4 = New DevExpress.XtraEditors.LabelControl
         Me.LabelControl3 = New DevExpress.XtraEditors.LabelControl
         Me.LabelControl1 = New DevExpress.XtraEditors.LabelControl
-        Me.BtnSearixteVanGroup = New DevExpress.XtraEditors.PopupContainerEdit
+        Me.BtnSearchAssetGroup = New DevExpress.XtraEditors.PopupContainerEdit
         Me.colMODEL = New DevExpress.XtraGrid.Columns.GridColumn
         Me.colPURCHASE_CODE = New DevExpress.XtraGrid.Columns.GridColumn
         CType(Me.PopupContainerControl1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -61,7 +61,7 @@ Partial Class SearixteVanGroup
         CType(Me.TbxAssetGroupDesc.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TbxModel.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TbxAssetGroup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.BtnSearixteVanGroup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BtnSearchAssetGroup.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'PopupContainerControl1
@@ -258,19 +258,19 @@ Partial Class SearixteVanGroup
         Me.LabelControl1.TabIndex = 0
         Me.LabelControl1.Text = "หมวดทรัพย์สิน"
         '
-        'BtnSearixteVanGroup
+        'BtnSearchAssetGroup
         '
-        Me.BtnSearixteVanGroup.Location = New System.Drawing.Point(0, 0)
-        Me.BtnSearixteVanGroup.Name = "BtnSearixteVanGroup"
+        Me.BtnSearchAssetGroup.Location = New System.Drawing.Point(0, 0)
+        Me.BtnSearchAssetGroup.Name = "BtnSearchAssetGroup"
         SerializableAppearanceObject1.ForeColor = System.Drawing.Color.Black
         SerializableAppearanceObject1.Options.UseForeColor = True
-        Me.BtnSearixteVanGroup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "ค้นหาหมวดทรัพย์สิน", -1, True, True, True, DevExpress.Utils.HorzAlignment.Near, My.Resources.Resources.viewmag20, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject1)})
-        Me.BtnSearixteVanGroup.Properties.CloseOnLostFocus = False
-        Me.BtnSearixteVanGroup.Properties.CloseOnOuterMouseClick = False
-        Me.BtnSearixteVanGroup.Properties.PopupControl = Me.PopupContainerControl1
-        Me.BtnSearixteVanGroup.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor
-        Me.BtnSearixteVanGroup.Size = New System.Drawing.Size(136, 26)
-        Me.BtnSearixteVanGroup.TabIndex = 124
+        Me.BtnSearchAssetGroup.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Glyph, "ค้นหาหมวดทรัพย์สิน", -1, True, True, True, DevExpress.Utils.HorzAlignment.Near, My.Resources.Resources.viewmag20, New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None), SerializableAppearanceObject1)})
+        Me.BtnSearchAssetGroup.Properties.CloseOnLostFocus = False
+        Me.BtnSearchAssetGroup.Properties.CloseOnOuterMouseClick = False
+        Me.BtnSearchAssetGroup.Properties.PopupControl = Me.PopupContainerControl1
+        Me.BtnSearchAssetGroup.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.HideTextEditor
+        Me.BtnSearchAssetGroup.Size = New System.Drawing.Size(136, 26)
+        Me.BtnSearchAssetGroup.TabIndex = 124
         '
         'colMODEL
         '
@@ -290,13 +290,13 @@ Partial Class SearixteVanGroup
         Me.colPURCHASE_CODE.VisibleIndex = 4
         Me.colPURCHASE_CODE.Width = 117
         '
-        'SearixteVanGroup
+        'SearchAssetGroup
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.BtnSearixteVanGroup)
+        Me.Controls.Add(Me.BtnSearchAssetGroup)
         Me.Controls.Add(Me.PopupContainerControl1)
-        Me.Name = "SearixteVanGroup"
+        Me.Name = "SearchAssetGroup"
         Me.Size = New System.Drawing.Size(136, 26)
         CType(Me.PopupContainerControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PopupContainerControl1.ResumeLayout(False)
@@ -310,7 +310,7 @@ Partial Class SearixteVanGroup
         CType(Me.TbxAssetGroupDesc.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TbxModel.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TbxAssetGroup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BtnSearixteVanGroup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BtnSearchAssetGroup.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -332,7 +332,7 @@ Partial Class SearixteVanGroup
     Friend WithEvents BtnSearch As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents CboAssetType As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents BtnSearixteVanGroup As DevExpress.XtraEditors.PopupContainerEdit
+    Friend WithEvents BtnSearchAssetGroup As DevExpress.XtraEditors.PopupContainerEdit
     Friend WithEvents DataColumn4 As System.Data.DataColumn
     Friend WithEvents DataColumn5 As System.Data.DataColumn
     Friend WithEvents TbxPurchaseCode As DevExpress.XtraEditors.TextEdit

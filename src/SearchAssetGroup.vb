@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
 
-Public Class SearixteVanGroup
+Public Class SearchAssetGroup
 
     Dim Sqlconn As New SqlConnection(GetAccountSqlConnString)
 
-    Private Sub SearixteVanGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SearchAssetGroup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Sqlconn.Open()
 
