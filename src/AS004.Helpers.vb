@@ -16,8 +16,7 @@ Partial Public Class AS004
         ' Image.FromStream needs its stream kept open for as long as the image is used, so the
         ' stream is not closed here.
         Dim _ms As New System.IO.MemoryStream(CType(DataStream, Byte()), 0, DataStream.Length)
-        Dim img As Object = Image.FromStream(_ms)
-        Return CType(img, Image)
+        Return Image.FromStream(_ms)
     End Function
 
     Private Function ImageToStream(ByVal InputImage As Image) As Byte()
@@ -43,9 +42,9 @@ Partial Public Class AS004
 
             ' The Tag reads "FINDING" only while the focused row is moved from code, so
             ' focus-change code can tell this apart from a user click.
-            CType(GridCtr, DevExpress.XtraGrid.GridControl).Tag = "FINDING"
+            GridCtr.Tag = "FINDING"
             GridViewCtr.FocusedRowHandle = i
-            CType(GridCtr, DevExpress.XtraGrid.GridControl).Tag = Nothing
+            GridCtr.Tag = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -327,12 +326,12 @@ Partial Public Class AS004
             ad.SelectCommand.Parameters.AddWithValue("@DEPREE_FLAG", IIf(FormMode = "AS004", "*", DBNull.Value))
             ' The grid's Tag reads "LOADING" only while the rows are being filled, and is reset to
             ' Nothing afterwards.
-            CType(GridControl1, DevExpress.XtraGrid.GridControl).Tag = "LOADING"
+            GridControl1.Tag = "LOADING"
             ' Fill adds rows to what is already in the table, so it is cleared first to avoid
             ' stale or repeated rows.
             DataTable1.Clear()
             ad.Fill(DataTable1)
-            CType(GridControl1, DevExpress.XtraGrid.GridControl).Tag = Nothing
+            GridControl1.Tag = Nothing
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -275,7 +275,7 @@ Partial Public Class AS004
         If TbxLife.Text <> "" Then
             ' The rate is 100 divided by the life, shown in "N" format: life 3 gives 33.33, life 8
             ' gives 12.50.
-            TbxRATE.Text = (Val(CObj(100 / Val(TbxLife.Text)))).ToString("N")
+            TbxRATE.Text = Val(100 / Val(TbxLife.Text)).ToString("N")
         Else
             TbxRATE.Text = ""
         End If

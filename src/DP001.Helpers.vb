@@ -19,9 +19,7 @@ Partial Public Class DP001
         ' The stream is not disposed, because an Image made by Image.FromStream needs its stream
         ' open for as long as the image is used.
         Dim ms As New IO.MemoryStream(DataStream, 0, DataStream.Length)
-        Dim img As Object
-        img = Image.FromStream(ms)
-        Return img
+        Return Image.FromStream(ms)
     End Function
     Private Function FindGridRow(ByVal GridCtr As DevExpress.XtraGrid.GridControl, ByVal GridViewCtr As GridView, ByVal ColumnName As String, ByVal SearchText As String) As Integer
         Dim GridMainView As ColumnView = CType(GridCtr.MainView, ColumnView)

@@ -17,8 +17,7 @@ Partial Public Class DP003
         ' gives no image.
         Dim File As New MemoryStream(DataStream, 0, DataStream.Length)
 
-        Dim Obj = Image.FromStream(File)
-        Return Obj
+        Return Image.FromStream(File)
     End Function
 
     Private Function FindGridRow(ByVal GridCtr As DevExpress.XtraGrid.GridControl, ByVal GridViewCtr As DevExpress.XtraGrid.Views.Grid.GridView, ByVal ColumnName As String, ByVal SearchText As String) As Integer
