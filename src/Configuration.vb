@@ -39,9 +39,9 @@ Module Configuration
 
         ConfigLoader = New ArrayList
         Dim inipath_loader As New IniFile(inipath)
-        Dim datatest As New ArrayList
+        Dim ipformat_list As New ArrayList
         ' Without the configuration file the program shows a message and ends.
-        If inipath_loader.IsCFGFileExit = False Then
+        If inipath_loader.IsCFGFileExist = False Then
             MsgBox("Program Config File not Exit.")
             End
         End If
@@ -59,15 +59,15 @@ Module Configuration
         For i As Integer = 1 To n
             ' Sections are named DATABASE_01, DATABASE_02 and so on. IPFORMAT holds the first
             ' three octets of a subnet.
-            datatest.Add(inipath_loader.GetString("DATABASE_" & i.ToString("00"), "IPFORMAT", "192.168.1"))
+            ipformat_list.Add(inipath_loader.GetString("DATABASE_" & i.ToString("00"), "IPFORMAT", "192.168.1"))
         Next
 
         Dim selecteddatabase As Integer = 0
 
-        For i As Integer = 0 To datatest.Count - 1
+        For i As Integer = 0 To ipformat_list.Count - 1
             For Each statement In serverlist_detail
                 Dim chkstring As String = statement.Substring(0, statement.LastIndexOf("."))
-                If (String.Compare(datatest.Item(i).ToString, chkstring) = 0) Then
+                If (String.Compare(ipformat_list.Item(i).ToString, chkstring) = 0) Then
                     ' Holds the 1-based section number, not a list index.
                     ConfigLoader.Add(i + 1)
                 End If

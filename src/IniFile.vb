@@ -8,7 +8,7 @@ Public Class IniFile
 
     Public Sub New(ByVal path As String)
         FilePath = path
-        If Not IsCFGFileExit Then Exit Sub
+        If Not IsCFGFileExist Then Exit Sub
         Dim current As Dictionary(Of String, String) = Nothing
         For Each rawLine As String In System.IO.File.ReadAllLines(FilePath)
             Dim line As String = rawLine.Trim
@@ -29,7 +29,7 @@ Public Class IniFile
     ''' <summary>
     ''' True when the file exists.
     ''' </summary>
-    Public Function IsCFGFileExit() As Boolean
+    Public Function IsCFGFileExist() As Boolean
         Return System.IO.File.Exists(FilePath)
     End Function
 

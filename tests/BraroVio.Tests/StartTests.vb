@@ -81,11 +81,11 @@ Public Class StartTests
     <Fact>
     Public Sub IniFileReadsKeysAndFallsBackToDefaults()
         Dim ini As New IniFile(WriteIni("; comment" & vbLf & "[A]" & vbLf & "KEY = value" & vbLf & "KEY=second"))
-        Assert.True(ini.IsCFGFileExit)
+        Assert.True(ini.IsCFGFileExist)
         Assert.Equal("value", ini.GetString("a", "key", "d"))
         Assert.Equal("d", ini.GetString("A", "OTHER", "d"))
         Dim missing As New IniFile(IO.Path.Combine(IO.Path.GetTempPath(), "none-" & Guid.NewGuid.ToString("N") & ".INI"))
-        Assert.False(missing.IsCFGFileExit)
+        Assert.False(missing.IsCFGFileExist)
         Assert.Equal("5", missing.GetString("GENERAL", "DATABASE_COUNT", "5"))
     End Sub
 
