@@ -11,7 +11,8 @@ XVFB=()
 [ -z "$DISPLAY" ] && XVFB=(xvfb-run -a -s "-screen 0 1024x768x24")
 set +e
 rm -f "$OUT/results.xml"
-(cd "$OUT" && MONO_IOMAP=all "${XVFB[@]}" mono "$RUNNER" BraroVio.Tests.dll -parallel none -noshadow -noappdomain -xml results.xml)
+# A home of its own: Mono's file dialog opens in the last folder kept in ~/.mono, and refuses every name while that folder is gone.
+(cd "$OUT" && HOME=$(mktemp -d) MONO_IOMAP=all "${XVFB[@]}" mono "$RUNNER" BraroVio.Tests.dll -parallel none -noshadow -noappdomain -xml results.xml)
 python3 - "$OUT/results.xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 try:
